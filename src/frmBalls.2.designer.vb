@@ -1,0 +1,56 @@
+Partial Friend Class frmBalls
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdBall_0 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_1 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_2 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_3 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_4 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_5 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_6 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_7 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_8 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_9 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_10 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_11 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_12 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_13 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_14 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_15 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_16 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_17 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_18 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_19 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_20 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_21 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_22 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_23 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_24 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_25 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_26 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_27 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_28 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_29 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_30 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_31 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_32 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_33 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_34 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_35 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_36 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_37 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_38 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_39 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_40 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_41 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_42 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_43 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_44 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_45 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_46 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_47 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_48 As System.Windows.Forms.Button
+    Public WithEvents cmdBall_49 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class

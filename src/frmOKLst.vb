@@ -111,7 +111,8 @@ Friend Class frmOKLst
 			ElseIf KeyCode = 122 Then  'F11
 				PlayingListHelp()
 			ElseIf KeyCode = 123 Then  'F12
-				frmZero.Show()
+				RTYPE = 2 : Baslama = 1 : Bitis = CInt(FileLen("SKORLOTO.OKL") / Len(Kolon))
+				frmRep.Show()
 			End If
 			
 			' ShowPage runs after every other key, including F1 to F4, so additions, edits and

@@ -99,10 +99,10 @@ Partial Friend Class frmProhibit
             ' Number of Kolon-sized records in the file, which becomes the last record shown.
             Bitis = CInt(FileLen("SKORLOTO.OKL") / Len(Kolon))
             If Bitis > 0 Then
-                ' RTYPE tells frmResFilt which file to read: 0 for RES, 1 for LST, 2 for OKL.
+                ' RTYPE tells frmRep which file to read: 0 for RES, 1 for LST, 2 for OKL.
                 RTYPE = 2
                 Baslama = 1
-                frmResFilt.Show()
+                frmRep.Show()
             End If
         End If
     End Sub
@@ -113,7 +113,7 @@ Partial Friend Class frmProhibit
             If Bitis > 0 Then
                 RTYPE = 0
                 Baslama = 1
-                frmResFilt.Show()
+                frmRep.Show()
             End If
         End If
     End Sub
@@ -124,7 +124,7 @@ Partial Friend Class frmProhibit
             If Bitis > 0 Then
                 RTYPE = 1
                 Baslama = 1
-                frmResFilt.Show()
+                frmRep.Show()
             End If
         End If
     End Sub

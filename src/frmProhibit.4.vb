@@ -7,6 +7,34 @@ Partial Friend Class frmProhibit
     Public WithEvents Command2 As System.Windows.Forms.Button
     Public WithEvents Command6 As System.Windows.Forms.Button
     Public WithEvents Command7 As System.Windows.Forms.Button
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        If ECL Then mnuEliminateList_Click(mnuEliminateList, New System.EventArgs()) Else mnuGenerateList_Click(mnuGenerateList, New System.EventArgs())
+    End Sub
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+        frmComLst.Show()
+    End Sub
+    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+        frmYSK6.Show()
+    End Sub
+    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+        frmYasak2.Show()
+    End Sub
+    Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
+        frmOKLst.Show()
+    End Sub
+    Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+        frmResults.Show()
+    End Sub
+    Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
+        End
+    End Sub
+    Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
+        TestOneCombination()
+    End Sub
+    Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command10.Click
+        Text3_0.Text = "" : Text3_1.Text = "" : Text3_2.Text = "" : Text3_3.Text = "" : Text3_4.Text = "" : Text3_5.Text = ""
+        Text3_0.Focus()
+    End Sub
     Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
         Beep()
         If MsgBox("Görünen kombinasyonu oynanan kolonlara eklemek (SKORLOTO.OKL dosyasına kayıtlamak) istiyormusunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, " SKORLOTO 417 KOMBİNATÖR Uyarlama 4.5") <> MsgBoxResult.Yes Then Exit Sub

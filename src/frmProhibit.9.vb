@@ -592,7 +592,7 @@ Partial Friend Class frmProhibit
 
             ' This seeds the VB random generator from the seconds since midnight, so draws differ
             ' between runs.
-            Call Randomize(Timer)
+            Call Randomize(DateAndTime.Timer)
 
             ' NUMARA is 1-based here; positions 1..6 are filled and shown in Text3_0..Text3_5.
             Main.NUMARA(1) = Main.GetRandomSelectedBalls((1))

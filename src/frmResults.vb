@@ -377,7 +377,7 @@ Friend Class frmResults
 
         If Bitis < 1 Then Exit Sub
         RTYPE = 0
-        frmResFilt.Show()
+        frmRep.Show()
     End Sub
 
     Private Sub DeleteAllResults()

@@ -293,6 +293,20 @@ Partial Friend Class frmProhibit
 			Next 
 		End If
 		
+		' At Least One Prime
+		If ASZ Then
+			TMP3 = 0
+			For I2 = 1 To 6
+				Select Case Numara(I2)
+					Case 2, 3, 5, 7, 11, 13, 17, 19, 23, 29, 31, 37, 41, 43, 47
+						TMP3 = TMP3 + 1
+				End Select
+			Next 
+			If TMP3 = 0 Then
+				Exit Function
+			End If
+		End If
+		
 		Level2Filtering = True
 	End Function
 	
@@ -541,71 +555,71 @@ Partial Friend Class frmProhibit
 	''' Check boxes are mirrored in pairs 1-14, 2-13, 3-12, 4-11, 5-10, 6-9, 7-8. Setting CheckState
 	''' does not raise Click, so the partner's handler does not echo the change back.
 	''' </summary>
-	Private Sub Check6_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_1.Click
 		Check6_14.CheckState = Check6_1.CheckState
 	End Sub
 	
-	Private Sub Check6_14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_14.Click
 		Check6_1.CheckState = Check6_14.CheckState
 	End Sub
 	
-	Private Sub Check6_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_2.Click
 		Check6_13.CheckState = Check6_2.CheckState
 	End Sub
 	
-	Private Sub Check6_13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_13.Click
 		Check6_2.CheckState = Check6_13.CheckState
 	End Sub
 	
-	Private Sub Check6_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_12.Click
 		Check6_3.CheckState = Check6_12.CheckState
 	End Sub
 	
-	Private Sub Check6_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_3.Click
 		Check6_12.CheckState = Check6_3.CheckState
 	End Sub
 	
-	Private Sub Check6_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_11.Click
 		Check6_4.CheckState = Check6_11.CheckState
 	End Sub
 	
-	Private Sub Check6_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_4.Click
 		Check6_11.CheckState = Check6_4.CheckState
 	End Sub
 	
-	Private Sub Check6_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_5.Click
 		Check6_10.CheckState = Check6_5.CheckState
 	End Sub
 	
-	Private Sub Check6_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_10.Click
 		Check6_5.CheckState = Check6_10.CheckState
 	End Sub
 	
-	Private Sub Check6_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_6.Click
 		Check6_9.CheckState = Check6_6.CheckState
 	End Sub
 	
-	Private Sub Check6_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_9.Click
 		Check6_6.CheckState = Check6_9.CheckState
 	End Sub
 	
-	Private Sub Check6_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_7.Click
 		Check6_8.CheckState = Check6_7.CheckState
 	End Sub
 	
-	Private Sub Check6_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Check6_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check6_8.Click
 		Check6_7.CheckState = Check6_8.CheckState
 	End Sub
 	
-	Private Sub mnuShowBag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub mnuShowBag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowBag.Click
 		frmBalls.Show()
 	End Sub
 	
-	Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 		ECL = False
 	End Sub
 	
-	Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 		ECL = True
 	End Sub
 	

@@ -1,7 +1,7 @@
 Partial Friend Class frmProhibit
     Inherits System.Windows.Forms.Form
 
-    Private Sub mnuLoadBalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuLoadBalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLoadBalls.Click
         Beep()
         If Dir$("SKORLOTO.DAT") = "SKORLOTO.DAT" Then
             If MsgBox("Topları SKORLOTO.DAT dosyasından yüklemek istiyormusunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, " SKORLOTO 2005.NET Kombinatör") = MsgBoxResult.Yes Then
@@ -72,11 +72,11 @@ Partial Friend Class frmProhibit
         End If
     End Sub
 
-    Private Sub mnuShowBanko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuShowBanko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowBanko.Click
         frmBanko.Show()
     End Sub
 
-    Private Sub mnuSelectAllBalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSelectAllBalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSelectAllBalls.Click
         ' Does nothing when all 49 balls are already chosen and no banko is set.
         If Bag(0) < 49 Or Banko(0) > 0 Then
             For x = 1 To 49
@@ -94,7 +94,7 @@ Partial Friend Class frmProhibit
         MsgBox("F1 = Filtreleri Kombinasyon Listesine Uygula" & vbCr & "F2 = Mevcut Kombinasyon Listesini Göster" & vbCr & "F3 = Sonuçları (Çıkan Kolonları) Göster" & vbCr & "F4 = Oynanan Kolonlar Listesini Göster" & vbCr & "F5 = Filtreleme Seçimini 'SKORLOTO.FLT' Dosyasından Yükle" & vbCr & "F6 = Filtreleme Seçimini 'SKORLOTO.FLT' Dosyasına Kayıtla" & vbCr & "F7 = Yasak İkilileri Göster/Değiştir" & vbCr & "F8 = Yasak Altılıları (Kombinasyonları) Göster/Değiştir" & vbCr & vbCr & "F9 = Görünen Kombinasyonu Test Et" & vbCr & vbCr & "F10 = Komut Yardımı" & vbCr & "F11 = Kombinasyonların Filtrelenme Amacı" & vbCr & "F12 = Kullanılan Terimlerin Anlamları" & vbCr & vbCr & "ESC = Kapat", , " SKORLOTO 2005.NET Kombinatör (u5.1) © Kemal Örnek")
     End Sub
 
-    Private Sub OynananlarınTekrarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OynananlarınTekrarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOKLRepetitions.Click
         If Dir$("SKORLOTO.OKL") = "SKORLOTO.OKL" Then
             ' Number of Kolon-sized records in the file, which becomes the last record shown.
             Bitis = CInt(FileLen("SKORLOTO.OKL") / Len(Kolon))
@@ -107,7 +107,7 @@ Partial Friend Class frmProhibit
         End If
     End Sub
 
-    Private Sub mnuRepetitions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuRepetitions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRepetitions.Click
         If Dir$("SKORLOTO.RES") = "SKORLOTO.RES" Then
             Bitis = CInt(FileLen("SKORLOTO.RES") / Len(Kolon))
             If Bitis > 0 Then
@@ -118,7 +118,7 @@ Partial Friend Class frmProhibit
         End If
     End Sub
 
-    Private Sub mnuLstRepetitions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuLstRepetitions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLstRepetitions.Click
         If Dir$("SKORLOTO.LST") = "SKORLOTO.LST" Then
             Bitis = CInt(FileLen("SKORLOTO.LST") / Len(Kolon))
             If Bitis > 0 Then

@@ -5,6 +5,7 @@ Partial Friend Class frmProhibit
         Dim x As Short, y As Short, c As Short
         ' Any early Exit Function returns False.
         Dim Chk(49) As Boolean : Conditions = False
+        Dim Given As LotoKolonu = Kolon
         Numara(1) = Kolon.Sayi1 : Numara(2) = Kolon.Sayi2 : Numara(3) = Kolon.Sayi3 : Numara(4) = Kolon.Sayi4 : Numara(5) = Kolon.Sayi5 : Numara(6) = Kolon.Sayi6
         Chk(Numara(1)) = True : Chk(Numara(2)) = True : Chk(Numara(3)) = True : Chk(Numara(4)) = True : Chk(Numara(5)) = True : Chk(Numara(6)) = True
         If TCF = True Then
@@ -140,9 +141,9 @@ Partial Friend Class frmProhibit
         Else
             If SimilarityCheck() = True Then Conditions = True
         End If
-        ' Reached only when no earlier filter exited, so a rejected ticket leaves Kolon as given.
-        ' A ticket that fails the last checks is still written back sorted.
-        Kolon.Sayi1 = Numara(1) : Kolon.Sayi2 = Numara(2) : Kolon.Sayi3 = Numara(3) : Kolon.Sayi4 = Numara(4) : Kolon.Sayi5 = Numara(5) : Kolon.Sayi6 = Numara(6)
+        ' Reached only when no earlier filter exited. Level2Filtering and SimilarityCheck read records
+        ' into Kolon, so a rejected ticket gets Kolon back as given; a passing one is written back sorted.
+        If Conditions Then Kolon.Sayi1 = Numara(1) : Kolon.Sayi2 = Numara(2) : Kolon.Sayi3 = Numara(3) : Kolon.Sayi4 = Numara(4) : Kolon.Sayi5 = Numara(5) : Kolon.Sayi6 = Numara(6) Else Kolon = Given
     End Function
     Public Sub mnuSaveBalls_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSaveBalls.Click
         ' Needs at least six balls between Bag and Banko.
@@ -163,12 +164,10 @@ Partial Friend Class frmProhibit
                 FilePut(DatFileNo, y, x + 1)
             Next
         End If
-        If Banko(0) > 0 Then
-            For x = 0 To Banko(0)
-                y = Banko(x)
-                FilePut(DatFileNo, y, 51 + x)
-            Next
-        End If
+        For x = 0 To Banko(0)
+            y = Banko(x)
+            FilePut(DatFileNo, y, 51 + x)
+        Next
         FileClose(DatFileNo)
         Beep()
         MsgBox("Seçilen toplar SKORLOTO.DAT dosyasına kayıtlandı...", MsgBoxStyle.OkOnly, "SKORLOTO 2005 Kombinatör")

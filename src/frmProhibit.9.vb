@@ -57,31 +57,30 @@ Partial Friend Class frmProhibit
 				Option1.Checked = True
 		End Select
 		
-		' A positive SP entry ticks its box. Zero or less leaves the box in whatever state it
-		' already has, so nothing is cleared here.
-		If Main.SP(0) > 0 Then Check1_0.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(1) > 0 Then Check1_1.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(2) > 0 Then Check1_2.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(3) > 0 Then Check1_3.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(4) > 0 Then Check1_4.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(5) > 0 Then Check1_5.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(6) > 0 Then Check1_6.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(7) > 0 Then Check1_7.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(8) > 0 Then Check1_8.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(9) > 0 Then Check1_9.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(10) > 0 Then Check1_10.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(11) > 0 Then Check1_11.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(12) > 0 Then Check1_12.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(13) > 0 Then Check1_13.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(14) > 0 Then Check1_14.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(15) > 0 Then Check1_15.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(16) > 0 Then Check1_16.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(17) > 0 Then Check1_17.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(18) > 0 Then Check1_18.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(19) > 0 Then Check1_19.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(20) > 0 Then Check1_20.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(21) > 0 Then Check1_21.CheckState = System.Windows.Forms.CheckState.Checked
-		If Main.SP(22) > 0 Then Check1_22.CheckState = System.Windows.Forms.CheckState.Checked
+		' A positive SP entry ticks its box and any other value clears it.
+		Check1_0.Checked = Main.SP(0) > 0
+		Check1_1.Checked = Main.SP(1) > 0
+		Check1_2.Checked = Main.SP(2) > 0
+		Check1_3.Checked = Main.SP(3) > 0
+		Check1_4.Checked = Main.SP(4) > 0
+		Check1_5.Checked = Main.SP(5) > 0
+		Check1_6.Checked = Main.SP(6) > 0
+		Check1_7.Checked = Main.SP(7) > 0
+		Check1_8.Checked = Main.SP(8) > 0
+		Check1_9.Checked = Main.SP(9) > 0
+		Check1_10.Checked = Main.SP(10) > 0
+		Check1_11.Checked = Main.SP(11) > 0
+		Check1_12.Checked = Main.SP(12) > 0
+		Check1_13.Checked = Main.SP(13) > 0
+		Check1_14.Checked = Main.SP(14) > 0
+		Check1_15.Checked = Main.SP(15) > 0
+		Check1_16.Checked = Main.SP(16) > 0
+		Check1_17.Checked = Main.SP(17) > 0
+		Check1_18.Checked = Main.SP(18) > 0
+		Check1_19.Checked = Main.SP(19) > 0
+		Check1_20.Checked = Main.SP(20) > 0
+		Check1_21.Checked = Main.SP(21) > 0
+		Check1_22.Checked = Main.SP(22) > 0
 		
 		If Main.SP2N > 0 Then
 			Check2n.CheckState = System.Windows.Forms.CheckState.Checked
@@ -470,35 +469,35 @@ Partial Friend Class frmProhibit
 			Option13.Checked = True
 		End If
 		
-		' SPTC is read as a 7-bit mask, and each bit ticks a mirrored pair of boxes (64 ticks 6_1
-		' and 6_14, down to 1 ticking 6_7 and 6_8). The field is reduced in place, so later code
-		' sees only the remainder. Example: 37 ticks the 32, 4 and 1 pairs and leaves Main.SPTC at
-		' 1.
+		' SPTC is read as a 7-bit mask, and each bit ticks a mirrored pair of boxes (64 ticks 6_7
+		' and 6_8, down to 1 ticking 6_1 and 6_14, as ApplyFilters adds them). The field is reduced
+		' in place, so later code sees only the remainder. Example: 37 ticks the 32, 4 and 1 pairs
+		' and leaves Main.SPTC at 1.
 		If Main.SPTC >= 64 Then
-			Check6_1.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_14.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_7.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_8.CheckState = System.Windows.Forms.CheckState.Checked
 			Main.SPTC = Main.SPTC - 64
 		Else
-			Check6_1.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_14.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_7.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_8.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		If Main.SPTC >= 32 Then
-			Check6_2.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_13.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_6.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_9.CheckState = System.Windows.Forms.CheckState.Checked
 			Main.SPTC = Main.SPTC - 32
 		Else
-			Check6_2.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_13.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_6.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_9.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		If Main.SPTC >= 16 Then
-			Check6_3.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_12.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_5.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_10.CheckState = System.Windows.Forms.CheckState.Checked
 			Main.SPTC = Main.SPTC - 16
 		Else
-			Check6_3.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_12.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_5.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_10.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		If Main.SPTC >= 8 Then
@@ -511,31 +510,31 @@ Partial Friend Class frmProhibit
 		End If
 		
 		If Main.SPTC >= 4 Then
-			Check6_5.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_10.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_3.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_12.CheckState = System.Windows.Forms.CheckState.Checked
 			Main.SPTC = Main.SPTC - 4
 		Else
-			Check6_5.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_10.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_3.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_12.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		If Main.SPTC >= 2 Then
-			Check6_6.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_9.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_2.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_13.CheckState = System.Windows.Forms.CheckState.Checked
 			Main.SPTC = Main.SPTC - 2
 		Else
-			Check6_6.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_9.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_2.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_13.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		' The last test is > 0 rather than a subtraction. Any remainder left after the 2 step
-		' ticks the 6_7/6_8 pair, including values above 127 that the 64 step reduced only once.
+		' ticks the 6_1/6_14 pair, including values above 127 that the 64 step reduced only once.
 		If Main.SPTC > 0 Then
-			Check6_7.CheckState = System.Windows.Forms.CheckState.Checked
-			Check6_8.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_1.CheckState = System.Windows.Forms.CheckState.Checked
+			Check6_14.CheckState = System.Windows.Forms.CheckState.Checked
 		Else
-			Check6_7.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Check6_8.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_1.CheckState = System.Windows.Forms.CheckState.Unchecked
+			Check6_14.CheckState = System.Windows.Forms.CheckState.Unchecked
 		End If
 		
 		' Also inverted: a True TCF clears Check7.

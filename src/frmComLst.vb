@@ -463,7 +463,7 @@ Friend Class frmComLst
                 '
                 Me.Text = " 6/49 Kombinasyon Listesi"
                 ' Kombinasyon listesi gösterme başlangıcı
-                KayitNo = 1
+                KayitNo = 0
                 ShowPage()
                 '
             Else
@@ -674,7 +674,7 @@ Friend Class frmComLst
                 '
                 Me.Text = " 6/49 Kombinasyon Listesi"
                 ' Kombinasyon listesi gösterme başlangıcı
-                KayitNo = 1
+                KayitNo = 0
                 ShowPage()
                 '
             Else
@@ -893,7 +893,7 @@ Friend Class frmComLst
                 '
                 Me.Text = " 6/49 Kombinasyon Listesi"
                 ' Kombinasyon listesi gösterme başlangıcı
-                KayitNo = 1
+                KayitNo = 0
                 ShowPage()
                 '
             Else
@@ -1151,7 +1151,7 @@ Friend Class frmComLst
             '
             Me.Text = " 6/49 Kombinasyon Listesi"
             ' Kombinasyon listesi gösterme başlangıcı
-            KayitNo = 1
+            KayitNo = 0
             ShowPage()
             '
         End If

@@ -127,14 +127,14 @@ Public Class BallsTests
     <Fact>
     Public Sub CountOptionsAndF4ToF9ShowThatManyBoxes()
         Dim Banko As Form = ShowBanko()
-        Assert.Equal(0, Boxes().Count)
+        Assert.Equal(0, BankerBoxes().Count)
         For Count As Integer = 0 To 5
             Press(Banko, Keys.F4 + Count)
-            Assert.Equal(Count, Boxes().Count)
+            Assert.Equal(Count, BankerBoxes().Count)
             Assert.True(Forms.frmBanko.Controls("Option" & (Count + 1)).Checked)
         Next
         Forms.frmBanko.Option3.PerformClick()
-        Assert.Equal(2, Boxes().Count)
+        Assert.Equal(2, BankerBoxes().Count)
     End Sub
 
     <Fact>
@@ -167,7 +167,7 @@ Public Class BallsTests
         Assert.Equal("5,12,44", GetList(Main.Banko))
         Assert.Equal("3,20,30", GetList(Main.Bag))
         Assert.True(Forms.frmBanko.Option4.Checked)
-        Assert.Equal("5,12,44", String.Join(",", Boxes().Select(Function(b) b.Text)))
+        Assert.Equal("5,12,44", String.Join(",", BankerBoxes().Select(Function(b) b.Text)))
     End Sub
 
     <Fact>
@@ -214,7 +214,7 @@ Public Class BallsTests
         Assert.Equal("11,30", GetList(Main.Banko))
         Assert.Equal("10,12", GetList(Main.Bag))
         Assert.True(Forms.frmBanko.Option3.Checked)
-        Assert.Equal("11,30", String.Join(",", Boxes().Select(Function(b) b.Text)))
+        Assert.Equal("11,30", String.Join(",", BankerBoxes().Select(Function(b) b.Text)))
     End Sub
 
     <Fact>
@@ -230,11 +230,11 @@ Public Class BallsTests
     Public Sub SecimiSilClearsTheBankers()
         SetList(Main.Banko, 6, 9)
         ShowBanko()
-        Assert.Equal("6,9", String.Join(",", Boxes().Select(Function(b) b.Text)))
+        Assert.Equal("6,9", String.Join(",", BankerBoxes().Select(Function(b) b.Text)))
         Forms.frmBanko.mnuSil.PerformClick()
         Assert.Equal("", GetList(Main.Banko))
         Assert.True(Forms.frmBanko.Option1.Checked)
-        Assert.Empty(Boxes())
+        Assert.Empty(BankerBoxes())
     End Sub
 
     <Fact>
@@ -308,13 +308,13 @@ Friend Module BallsHelpers
     End Function
 
     ''' <summary>The visible number boxes of the banker window, first to last.</summary>
-    Friend Function Boxes() As List(Of TextBox)
+    Friend Function BankerBoxes() As List(Of TextBox)
         Return Enumerable.Range(1, 5).Select(Function(i) DirectCast(Forms.frmBanko.Controls("Text1_" & i), TextBox)).Where(Function(b) b.Visible).ToList()
     End Function
 
     Friend Sub Type(ByVal ParamArray Texts() As String)
-        For i As Integer = 0 To Math.Min(Texts.Length, Boxes().Count) - 1
-            Boxes()(i).Text = Texts(i)
+        For i As Integer = 0 To Math.Min(Texts.Length, BankerBoxes().Count) - 1
+            BankerBoxes()(i).Text = Texts(i)
         Next
     End Sub
 

@@ -174,14 +174,14 @@ Public Class ComLstTests
         WriteColumns(".LST", {1, 2, 3, 4, 5, 6})
         Press(OpenList(), Keys.F12)
         Assert.True(Forms.frmDCFilters.Visible)
-        Assert.True(Boxes().All(Function(b) b.Checked))
+        Assert.True(FilterBoxes().All(Function(b) b.Checked))
         Assert.True(Global.sl2005k.Main.DCF.All(Function(d) d))
     End Sub
 
     <Fact>
     Public Sub FilterBoxesSetTheChoiceWhichIsSavedAndLoaded()
         Forms.frmDCFilters.Show()
-        Dim b = Boxes()
+        Dim b = FilterBoxes()
         ClickBox(b(2)) : ClickBox(b(9))
         Assert.False(Global.sl2005k.Main.DCF(3))
         Assert.False(Global.sl2005k.Main.DCF(10))
@@ -193,7 +193,7 @@ Public Class ComLstTests
         Assert.False(Global.sl2005k.Main.DCF(3))
         Button("Kapat").PerformClick()
         Forms.frmDCFilters.Show()
-        Assert.False(Boxes()(2).Checked)
+        Assert.False(FilterBoxes()(2).Checked)
     End Sub
 
     <Fact>
@@ -226,7 +226,7 @@ Public Class ComLstTests
                      {3, 9, 24, 27, 31, 32}, {5, 6, 15, 18, 47, 49}, {3, 5, 6, 23, 24, 28}, {11, 27, 40, 43, 47, 49},
                      {1, 7, 14, 16, 27, 37}, {9, 13, 25, 31, 37, 39})
         Forms.frmDCFilters.Show()
-        Dim b = Boxes()
+        Dim b = FilterBoxes()
         Dim Counts As New List(Of String)
         For i As Integer = 0 To 9
             For j As Integer = 0 To 9
@@ -269,7 +269,7 @@ Friend Module ComLstHelpers
         Return Lines()(0).Split(" "c)(2)
     End Function
 
-    Friend Function Boxes() As List(Of CheckBox)
+    Friend Function FilterBoxes() As List(Of CheckBox)
         Return Enumerable.Range(1, 10).Select(Function(i) Part(Of CheckBox)(Forms.frmDCFilters, "Check" & i)).ToList()
     End Function
 

@@ -189,7 +189,9 @@ L1:
 		
 	End Sub
 	
-	Private Sub Text2_KeyPress(ByRef Index As Short, ByRef KeyAscii As Short)
+	Private Sub Text2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles _Text2_0.KeyPress, _Text2_1.KeyPress, _Text2_2.KeyPress, _Text2_3.KeyPress, _Text2_4.KeyPress, _Text2_5.KeyPress
+		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
+		Dim Index As Short = Text2.GetIndex(eventSender)
 		
 		If KeyAscii = 13 Then
 			' This turns the text back into its number, so "07" becomes "7" and "abc" becomes "0".

@@ -52,6 +52,14 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Boxes(Index) = Box
         End Sub
 
+        ''' <summary>The index the box was set at.</summary>
+        Public Function GetIndex(ByVal Box As TextBox) As Short
+            For Each Pair As KeyValuePair(Of Short, TextBox) In Boxes
+                If Pair.Value Is Box Then Return Pair.Key
+            Next
+            Return -1
+        End Function
+
         Default Public ReadOnly Property Item(ByVal Index As Short) As TextBox
             Get
                 Return Boxes(Index)

@@ -229,6 +229,7 @@ L1:
                 Text2(X).Text = CStr(SN(X))
             Next
             Frame1.Text = "SONUÇ= " & CStr(ResultNo)
+            FileClose(DosyaNo)
         End If
 
     End Sub

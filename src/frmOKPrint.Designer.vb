@@ -101,6 +101,7 @@
 		Me.Controls.Add(Label3)
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+		Me.KeyPreview = True
 		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
 		Me.Location = New System.Drawing.Point(3, 22)
 		Me.MaximizeBox = False

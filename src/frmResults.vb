@@ -898,7 +898,7 @@ PrinterOFF:
                 TxtDosyaNo = FreeFile()
                 FileOpen(TxtDosyaNo, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
                 Yazi = "SKORLOTO 2005.NET Kombinatör" & ChrW(13) & ChrW(10) & "<Sonuçların Kaos Filtreleriyle Uygunluğu>  [" & Date.Now.ToShortDateString & " ]" & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10)
-                For y = 1 To Len(Yazi) + 1
+                For y = 1 To Len(Yazi)
                     A = Mid(Yazi, y, 1)
                     LL = LL + 1
                     FilePut(TxtDosyaNo, A, LL)
@@ -927,7 +927,7 @@ PrinterOFF:
                 Yazi = "* 6 tek sayı veya 6 çift sayı olamaz koşulu:" & ChrW(13) & ChrW(10)
             Case Else
                 Yazi = ChrW(13) & ChrW(10) & "<Toplam " & (1 + Bitis - Baslama) & " sonuç (" & Baslama & "-" & Bitis & ") test edildi.>" & ChrW(13) & ChrW(10)
-                For y = 1 To Len(Yazi) + 1
+                For y = 1 To Len(Yazi)
                     A = Mid(Yazi, y, 1)
                     LL = LL + 1
                     FilePut(TxtDosyaNo, A, LL)
@@ -968,7 +968,7 @@ PrinterOFF:
             Kolon.Sayi6 = SM(6)
             FilePut(ResFileNo, Kolon, D)
         Next D
-        For y = 1 To Len(Yazi) + 1
+        For y = 1 To Len(Yazi)
             A = Mid(Yazi, y, 1)
             LL = LL + 1
             FilePut(TxtDosyaNo, A, LL)
@@ -1019,7 +1019,7 @@ PrinterOFF:
                     Yazi = Yazi & Kolon.Sayi6
                 End If
                 Yazi = Yazi & ChrW(13) & ChrW(10)
-                For y = 1 To Len(Yazi) + 1
+                For y = 1 To Len(Yazi)
                     A = Mid(Yazi, y, 1)
                     LL = LL + 1
                     FilePut(TxtDosyaNo, A, LL)
@@ -1037,7 +1037,7 @@ PrinterOFF:
         Else
             Yazi = "    Koşula Uymayan= YOK" & ChrW(13) & ChrW(10)
         End If
-        For y = 1 To Len(Yazi) + 1
+        For y = 1 To Len(Yazi)
             A = Mid(Yazi, y, 1)
             LL = LL + 1
             FilePut(TxtDosyaNo, A, LL)

@@ -151,7 +151,7 @@ L2:     Beep()
         End If
         Me.Text = " Yazmaya hazırlanıyor..."
         If PrintDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument2
+            PrintDialog1.Document = PrintDocument3
         Else
             GoTo L1
         End If
@@ -803,55 +803,55 @@ AfterSimLast62:
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 14 * font.GetHeight(e.Graphics)
-        strLine = "11-19 Arası En Yüksek Çıkma = " & GMAX(1)
+        strLine = "10-19 Arası En Yüksek Çıkma = " & GMAX(1)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 15 * font.GetHeight(e.Graphics)
-        strLine = "11-19 Arası En Düşük Çıkma = " & GMIN(1)
+        strLine = "10-19 Arası En Düşük Çıkma = " & GMIN(1)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 16 * font.GetHeight(e.Graphics)
         GAVG(1) = Int(1000 * GAVG(1)) / 1000
-        strLine = "11-19 Arası Çıkma Ortalaması = " & GAVG(1)
+        strLine = "10-19 Arası Çıkma Ortalaması = " & GAVG(1)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 17 * font.GetHeight(e.Graphics)
-        strLine = "21-29 Arası En Yüksek Çıkma = " & GMAX(2)
+        strLine = "20-29 Arası En Yüksek Çıkma = " & GMAX(2)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 18 * font.GetHeight(e.Graphics)
-        strLine = "21-29 Arası En Düşük Çıkma = " & GMIN(2)
+        strLine = "20-29 Arası En Düşük Çıkma = " & GMIN(2)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 19 * font.GetHeight(e.Graphics)
         GAVG(2) = Int(1000 * GAVG(2)) / 1000
-        strLine = "21-29 Arası Çıkma Ortalaması = " & GAVG(2)
+        strLine = "20-29 Arası Çıkma Ortalaması = " & GAVG(2)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 20 * font.GetHeight(e.Graphics)
-        strLine = "31-39 Arası En Yüksek Çıkma = " & GMAX(3)
+        strLine = "30-39 Arası En Yüksek Çıkma = " & GMAX(3)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 21 * font.GetHeight(e.Graphics)
-        strLine = "31-39 Arası En Düşük Çıkma = " & GMIN(3)
+        strLine = "30-39 Arası En Düşük Çıkma = " & GMIN(3)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 22 * font.GetHeight(e.Graphics)
         GAVG(3) = Int(1000 * GAVG(3)) / 1000
-        strLine = "31-39 Arası Çıkma Ortalaması = " & GAVG(3)
+        strLine = "30-39 Arası Çıkma Ortalaması = " & GAVG(3)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 23 * font.GetHeight(e.Graphics)
-        strLine = "41-49 Arası En Yüksek Çıkma = " & GMAX(4)
+        strLine = "40-49 Arası En Yüksek Çıkma = " & GMAX(4)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 24 * font.GetHeight(e.Graphics)
-        strLine = "41-49 Arası En Düşük Çıkma = " & GMIN(4)
+        strLine = "40-49 Arası En Düşük Çıkma = " & GMIN(4)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         y = topMargin + 25 * font.GetHeight(e.Graphics)
         GAVG(4) = Int(1000 * GAVG(4)) / 1000
-        strLine = "41-49 Arası Çıkma Ortalaması = " & GAVG(4)
+        strLine = "40-49 Arası Çıkma Ortalaması = " & GAVG(4)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
         ' Similarity figures exist only for results, matching what Load computes.
@@ -868,13 +868,13 @@ AfterSimLast62:
             strLine = "Son kolonun diğerleriyle en yüksek benzerliği = " & SMLMAX
             e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
-            SMAVG = SMA1 / SUMCOUNT
+            If SUMCOUNT1 > 0 Then SMAVG = SMA1 / SUMCOUNT1 Else SMAVG = 0
             SMAVG = Int(1000 * SMAVG) / 1000
             y = topMargin + 31 * font.GetHeight(e.Graphics)
             strLine = "Tüm kolonların bir öncekileriyle ortalama benzerliği = " & SMAVG
             e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
 
-            SMAVG = SMA2 / SUMCOUNT
+            If SUMCOUNT2 > 0 Then SMAVG = SMA2 / SUMCOUNT2 Else SMAVG = 0
             SMAVG = Int(1000 * SMAVG) / 1000
             y = topMargin + 32 * font.GetHeight(e.Graphics)
             strLine = "Tüm kolonların iki öncekileriyle ortalama benzerliği = " & SMAVG

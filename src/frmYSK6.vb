@@ -395,6 +395,7 @@ Friend Class frmYSK6
 		'YÜKLE
 		If SonKayit = 1 And KayitNo = 1 Then 
 			Kill("SKORLOTO.YSK")
+			Label1.Text = ""
 		Else
 			DosyaNo = FreeFile
 			FileOpen(DosyaNo, "SKORLOTO.YSK", OpenMode.Random, , , Len(Kolon))

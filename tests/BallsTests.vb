@@ -1,6 +1,4 @@
 ' The bag table (frmBalls) and the banker table (frmBanko), driven as a user runs them.
-Imports System.Drawing
-Imports System.IO
 Imports Main = sl2005k.Main
 
 Public Class BallsTests
@@ -49,7 +47,7 @@ Public Class BallsTests
         Assert.False(File.Exists(DataFile(".DAT")))
         Shown = Answering(Sub() Press(Forms.frmBalls, Keys.F3), "Yes")
         Assert.Contains("kayıtlandı", Shown(1))
-        Dim Records As List(Of Short) = ReadShorts()
+        Dim Records As Short() = ReadShorts(".DAT")
         Assert.Equal(50, Records.Count)
         Assert.Equal("3,5,9,44,0", String.Join(",", Records.Take(5)))
         Assert.Equal("5,9,44", GetList(Main.Bag))
@@ -57,7 +55,7 @@ Public Class BallsTests
 
     <Fact>
     Public Sub YukleAsksThenLoadsTheBagUpToTheFirstBadNumberWithoutBankers()
-        WriteShorts(5, 3, 7, 12, 60, 9)
+        WriteShorts(".DAT", 5, 3, 7, 12, 60, 9)
         SetList(Main.Banko, 7)
         ShowBalls()
         Ball(40).PerformClick()
@@ -73,7 +71,7 @@ Public Class BallsTests
     Public Sub YukleWarnsOfADamagedFileAndKeepsTheBag()
         SetList(Main.Bag, 8, 9)
         ShowBalls()
-        WriteShorts(3, 1, 2)
+        WriteShorts(".DAT", 3, 1, 2)
         Dim Shown As List(Of String) = Answering(Sub() Press(Forms.frmBalls, Keys.F2), "Yes")
         Assert.Contains("dosyası bozuk", Shown(1))
         Assert.Equal("8,9", GetList(Main.Bag))
@@ -195,7 +193,7 @@ Public Class BallsTests
         Dim Shown As List(Of String) = Answering(Sub() Forms.frmBanko.Command4.PerformClick(), "Yes")
         Assert.Contains("kayıtlamak istiyormusunuz", Shown(0))
         Assert.Contains("kayıtlandı", Shown(1))
-        Dim Records As List(Of Short) = ReadShorts()
+        Dim Records As Short() = ReadShorts(".DAT")
         Assert.Equal(53, Records.Count)
         Assert.True(Records.Take(50).All(Function(r) r = 0))
         Assert.Equal("2,8,21", String.Join(",", Records.Skip(50)))
@@ -204,7 +202,7 @@ Public Class BallsTests
 
     <Fact>
     Public Sub YukleAsksThenLoadsTheBankersAndTakesThemOutOfTheBag()
-        WriteShorts(New Short(49) {}.Concat({CShort(2), CShort(11), CShort(30)}).ToArray())
+        WriteShorts(".DAT", New Short(49) {}.Concat({CShort(2), CShort(11), CShort(30)}).ToArray())
         SetList(Main.Bag, 10, 11, 12)
         Dim Banko As Form = ShowBanko()
         Answering(Sub() Forms.frmBanko.mnuYukle.PerformClick(), "No")
@@ -220,7 +218,7 @@ Public Class BallsTests
     <Fact>
     Public Sub YukleWarnsOfADamagedBankerFileAndKeepsTheBankers()
         SetList(Main.Banko, 6)
-        WriteShorts(New Short(49) {}.Concat({CShort(3), CShort(11), CShort(12)}).ToArray())
+        WriteShorts(".DAT", New Short(49) {}.Concat({CShort(3), CShort(11), CShort(12)}).ToArray())
         Dim Shown As List(Of String) = Answering(Sub() Press(ShowBanko(), Keys.F2), "Yes")
         Assert.Contains("dosyası bozuk", Shown(1))
         Assert.Equal("6", GetList(Main.Banko))
@@ -330,15 +328,6 @@ Friend Module BallsHelpers
 
     Friend Function GetList(ByVal List As Short()) As String
         Return String.Join(",", List.Skip(1).Take(List(0)))
-    End Function
-
-    Friend Sub WriteShorts(ByVal ParamArray Records() As Short)
-        File.WriteAllBytes(DataFile(".DAT"), Records.SelectMany(Function(r) BitConverter.GetBytes(r)).ToArray())
-    End Sub
-
-    Friend Function ReadShorts() As List(Of Short)
-        Dim Bytes As Byte() = File.ReadAllBytes(DataFile(".DAT"))
-        Return Enumerable.Range(0, Bytes.Length \ 2).Select(Function(i) BitConverter.ToInt16(Bytes, 2 * i)).ToList()
     End Function
 
 End Module

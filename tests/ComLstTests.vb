@@ -1,6 +1,4 @@
 ' The combination list window (main window Command2), its text output and the default chaos filters.
-Imports System.IO
-Imports System.Reflection
 
 Public Class ComLstTests
 
@@ -249,11 +247,8 @@ Friend Module ComLstHelpers
     Friend Function OpenList() As Form
         Answering(Sub() Forms.frmProhibit.Show())
         Forms.frmProhibit.Command2.PerformClick()
-        ' Without a window manager on the test display the window system never activates a form,
-        ' so the activation it would deliver is raised here.
-        Dim f As Form = Forms.frmComLst
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
-        Return f
+        Activated(Forms.frmComLst)
+        Return Forms.frmComLst
     End Function
 
     Friend Function Numbered(ByVal Count As Integer) As Short()()

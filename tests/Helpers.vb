@@ -1,7 +1,5 @@
 ' Shared test helpers: a fresh data folder per test, the program's default form instances, and
 ' answers to its message boxes and input boxes as a user would give them.
-Imports System.IO
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -71,6 +69,35 @@ Friend Module Helpers
         Return Result
     End Function
 
+    ''' <summary>Writes two-byte records (the .DAT and .YS2 files) to a data file.</summary>
+    Friend Sub WriteShorts(ByVal Extension As String, ByVal ParamArray Records() As Short)
+        File.WriteAllBytes(DataFile(Extension), Records.SelectMany(Function(r) BitConverter.GetBytes(r)).ToArray())
+    End Sub
+
+    ''' <summary>Reads all two-byte records of a data file.</summary>
+    Friend Function ReadShorts(ByVal Extension As String) As Short()
+        Dim Bytes As Byte() = File.ReadAllBytes(DataFile(Extension))
+        Return Enumerable.Range(0, Bytes.Length \ 2).Select(Function(i) BitConverter.ToInt16(Bytes, 2 * i)).ToArray()
+    End Function
+
+    ''' <summary>Raises a form's Activated: without a window manager on the test display the window
+    ''' system never activates a form, so the activation it would deliver is raised here.</summary>
+    Friend Sub Activated(ByVal Target As Form)
+        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Types a character into a control through its protected OnKeyPress.</summary>
+    Friend Sub Key(ByVal Target As Control, ByVal C As Char)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {New KeyPressEventArgs(C)})
+    End Sub
+
+    ''' <summary>Presses a key on a control as the window system delivers it: the form sees it first
+    ''' only if its KeyPreview is set.</summary>
+    Friend Sub Key(ByVal Target As Control, ByVal K As Keys)
+        Dim M As Message = Message.Create(Target.Handle, &H100, New IntPtr(K), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {M})
+    End Sub
+
     ''' <summary>Presses a key on a form through its protected OnKeyDown, as KeyPreview delivers it.</summary>
     Friend Sub Press(ByVal Target As Form, ByVal Key As Keys)
         Dim m As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -78,7 +105,7 @@ Friend Module Helpers
     End Sub
 
     ''' <summary>Runs Action and answers each message box or input box it opens, in order: for a message
-    ''' box the button text ("Yes", "No", "OK"), for an input box the text to type before OK. Once the
+    ''' box or the print dialog (shown as "Print") the button text ("Yes", "No", "OK", "Cancel"), for an input box the text to type before OK. Once the
     ''' answers run out, a message box gets OK (or No) and an input box Cancel. Returns the texts shown.</summary>
     Friend Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As String) As List(Of String)
         Dim Shown As New List(Of String)
@@ -90,8 +117,8 @@ Friend Module Helpers
                                Busy = True
                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
                                    If f.IsDisposed OrElse Not f.Visible Then Continue For
-                                   If f.GetType().Name = "MessageBoxForm" Then
-                                       Shown.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                   If f.GetType().Name = "MessageBoxForm" OrElse (f.Modal AndAlso f.Text = "Print") Then
+                                       Shown.Add(If(f.Modal AndAlso f.Text = "Print", f.Text, CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))))
                                        Dim Answer As String = If(Queue.Count > 0, Queue.Dequeue(), Nothing)
                                        Click(f, If(Answer, "OK"), "OK", "No", "Cancel")
                                    ElseIf f.Modal Then

@@ -1,6 +1,4 @@
 ' The main window (frmProhibit): its menus, buttons, function keys and filters, driven as a user does.
-Imports System.Diagnostics
-Imports System.IO
 
 Public Class MainWindowTests
 
@@ -15,17 +13,10 @@ Public Class MainWindowTests
     ''' <summary>Writes the .DAT file and loads it through Toplar > load.</summary>
     Private Sub LoadBalls(ByVal Balls() As Short, Optional ByVal Bankers() As Short = Nothing)
         If Bankers Is Nothing Then Bankers = {}
-        Dim N As Integer = FreeFile()
-        FileOpen(N, DataFile(".DAT"), OpenMode.Random, , , 2)
-        FilePut(N, CShort(Balls.Length), 1)
-        For i As Integer = 1 To 49
-            FilePut(N, CShort(If(i <= Balls.Length, Balls(i - 1), 0)), i + 1)
-        Next
-        FilePut(N, CShort(Bankers.Length), 51)
-        For i As Integer = 1 To Bankers.Length
-            FilePut(N, Bankers(i - 1), 51 + i)
-        Next
-        FileClose(N)
+        Dim Records(50 + Bankers.Length) As Short
+        Records(0) = CShort(Balls.Length) : Balls.CopyTo(Records, 1)
+        Records(50) = CShort(Bankers.Length) : Bankers.CopyTo(Records, 51)
+        WriteShorts(".DAT", Records)
         Answering(Sub() P.mnuLoadBalls.PerformClick(), "Yes", "OK")
     End Sub
 
@@ -133,8 +124,7 @@ Public Class MainWindowTests
         Assert.Equal(Expected(Bag, {}, Function(c) Not c.Any(Function(v) c.Contains(v + 1) And c.Contains(v + 2))), NewList())
         P.Option1.Checked = True
         ' prohibited pair 1-2 from the .YS2 file
-        Dim N As Integer = FreeFile()
-        FileOpen(N, DataFile(".YS2"), OpenMode.Random, , , 2) : FilePut(N, CShort(52), 1) : FileClose(N)
+        WriteShorts(".YS2", 52)
         P.Check4.Checked = True
         Assert.Equal(Expected(Bag, {}, Function(c) Not (c.Contains(1) And c.Contains(2))), NewList())
         P.Check4.Checked = False

@@ -1,6 +1,4 @@
 ' Played columns (.OKL): the list window, hit scores, automatic prohibited pairs and the text output.
-Imports System.IO
-Imports System.Reflection
 
 Public Class PlayedTests
 
@@ -156,14 +154,14 @@ Public Class PlayedTests
         Y.Text1.Text = "2" : Y.Text2.Text = "3"
         Dim Shown = Answering(Sub() Press(Y, Keys.F1))
         Assert.Contains("3 ikili Yasak", Shown(0))
-        Assert.Equal({52S, 60S, 110S}, ReadPairs())
-        WritePairs(52, 2045, 923)
+        Assert.Equal({52S, 60S, 110S}, ReadShorts(".YS2"))
+        WriteShorts(".YS2", 52, 2045, 923)
         Y = Forms.frmYS2Flt
         Y.Show()
         Y.Text1.Text = "2" : Y.Text2.Text = "3"
         Y.Option2.Checked = True
         Answering(Sub() Y.Command1.PerformClick())
-        Assert.Equal({52S, 2045S, 60S, 110S, 923S}, ReadPairs())
+        Assert.Equal({52S, 2045S, 60S, 110S, 923S}, ReadShorts(".YS2"))
         Y = Forms.frmYS2Flt
         Y.Show()
         Y.Command2.PerformClick()
@@ -186,46 +184,3 @@ Public Class PlayedTests
         Assert.False(P.Visible)
     End Sub
 End Class
-
-Friend Module PlayedHelpers
-
-    ''' <summary>Raises Activated as the window system does when the window gets the focus.</summary>
-    Friend Sub Activated(ByVal Target As Form)
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Types a character into a control through its protected OnKeyPress.</summary>
-    Friend Sub Key(ByVal Target As Control, ByVal C As Char)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {New KeyPressEventArgs(C)})
-    End Sub
-
-    ''' <summary>Presses a key on a control as the window system delivers it: the form sees it first
-    ''' only if its KeyPreview is set.</summary>
-    Friend Sub Key(ByVal Target As Control, ByVal K As Keys)
-        Dim M As Message = Message.Create(Target.Handle, &H100, New IntPtr(K), IntPtr.Zero)
-        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {M})
-    End Sub
-
-    Friend Function ReadPairs() As Short()
-        Dim Result As New List(Of Short)
-        Dim Code As Short
-        Dim N As Integer = FreeFile()
-        FileOpen(N, DataFile(".YS2"), OpenMode.Random, , , 2)
-        For i As Integer = 1 To CInt(FileLen(DataFile(".YS2")) \ 2)
-            FileGet(N, Code, i)
-            Result.Add(Code)
-        Next
-        FileClose(N)
-        Return Result.ToArray()
-    End Function
-
-    Friend Sub WritePairs(ByVal ParamArray Codes() As Short)
-        Dim N As Integer = FreeFile()
-        FileOpen(N, DataFile(".YS2"), OpenMode.Random, , , 2)
-        For i As Integer = 0 To Codes.Length - 1
-            FilePut(N, Codes(i), i + 1)
-        Next
-        FileClose(N)
-    End Sub
-
-End Module

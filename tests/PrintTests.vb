@@ -1,8 +1,5 @@
 ' Printing: each print job as a user runs it (its window, its question answered Yes, the print
 ' dialog's OK), read back from the PDF the printer stand-in (stubs/printer/start.sh) leaves in ~/PDF.
-Imports System.Diagnostics
-Imports System.IO
-Imports System.Text.RegularExpressions
 
 Public Class PrintTests
 
@@ -36,7 +33,7 @@ Public Class PrintTests
         Press(Forms.frmComLst, Keys.F2)
         Dim p As Form = Forms.frmCLPrint
         Dim Before As Integer = Pdfs().Count
-        Assert.Equal({"Kombinasyon Listesi'ni printere bastırmak istiyormusunuz ?", "Print"}, Answer(Sub() Press(p, Keys.F1), "Yes", "Cancel"))
+        Assert.Equal({"Kombinasyon Listesi'ni printere bastırmak istiyormusunuz ?", "Print"}, Answering(Sub() Press(p, Keys.F1), "Yes", "Cancel"))
         Assert.Equal(" Kombinasyon Listesi", p.Text)
         Printed("Kolon 1 - 01 02 03 04 05 06 [ 021 ] < Toplam 1 kolon. >", Printing(Sub() Press(p, Keys.F1), "Yes", "OK"))
         Assert.Equal(Before + 1, Pdfs().Count)
@@ -129,42 +126,11 @@ Friend Module PrintHelpers
         Return Forms.frmRep
     End Function
 
-    ''' <summary>Runs Action, giving its message boxes and print dialog (shown as "Print") the answers
-    ''' in order (then OK), and returns the texts shown.</summary>
-    Friend Function Answer(ByVal Action As Action, ByVal ParamArray Answers() As String) As List(Of String)
-        Dim Shown As New List(Of String)
-        Dim Queue As New Queue(Of String)(Answers)
-        Dim T As New Timer With {.Interval = 50}
-        AddHandler T.Tick, Sub()
-                               For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                   If f.IsDisposed OrElse Not f.Visible Then Continue For
-                                   If f.GetType().Name = "MessageBoxForm" Then
-                                       Shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                   ElseIf f.Modal AndAlso f.Text = "Print" Then
-                                       Shown.Add(f.Text)
-                                   Else
-                                       Continue For
-                                   End If
-                                   Dim Text As String = If(Queue.Count > 0, Queue.Dequeue(), "OK")
-                                   FindAll(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = Text).PerformClick()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            Action()
-            Application.DoEvents()
-        Finally
-            T.Stop()
-            T.Dispose()
-        End Try
-        Return Shown
-    End Function
-
     ''' <summary>Answer, then waits for the printer stand-in to finish the job and returns the text of
     ''' the new PDF, in drawing order, its blanks and line ends made one space.</summary>
     Friend Function Printing(ByVal Action As Action, ByVal ParamArray Answers() As String) As String
         Dim Before As New HashSet(Of String)(Pdfs())
-        Answer(Action, Answers)
+        Answering(Action, Answers)
         Dim Waited As Stopwatch = Stopwatch.StartNew()
         Dim NewOnes As List(Of String)
         Do

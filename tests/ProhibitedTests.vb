@@ -1,7 +1,5 @@
 ' Prohibited pairs (the .YS2 window) and prohibited sixes (the .YSK window and its text output),
 ' driven as a user does from the main window.
-Imports System.IO
-Imports System.Reflection
 
 Public Class ProhibitedTests
 
@@ -84,11 +82,11 @@ Public Class ProhibitedTests
         Ys2Tick(Ys2Box(5))
         Dim Shown = Answering(Sub() Press(f, Keys.F2), "No")
         Assert.Single(Shown)
-        Assert.Equal({55S, 99S, 167S}, Ys2Read())
+        Assert.Equal({55S, 99S, 167S}, ReadShorts(".YS2"))
         Answering(Sub() Ys2Form.KayitlaMenuItem.PerformClick(), "Yes")
-        Assert.Equal({99S, 167S}, Ys2Read())
+        Assert.Equal({99S, 167S}, ReadShorts(".YS2"))
         Answering(Sub() Ys2Form.Command6.PerformClick(), "Yes")
-        Assert.Equal({99S, 167S}, Ys2Read())
+        Assert.Equal({99S, 167S}, ReadShorts(".YS2"))
     End Sub
 
     <Fact>
@@ -326,13 +324,13 @@ Public Class ProhibitedTests
         YskPrintForm.Show()
         Dim p As Form = Forms.frmYskPrint
         Dim Shown = Answering(Sub()
-                                  YskPrintKey(YskPrintForm.Command1, Keys.F10)
-                                  YskPrintKey(YskPrintForm.Command1, Keys.F1)
+                                  Key(YskPrintForm.Command1, Keys.F10)
+                                  Key(YskPrintForm.Command1, Keys.F1)
                               End Sub, "OK", "No")
         Assert.Equal(2, Shown.Count)
         Assert.StartsWith("F1= Yaz/Bas", Shown(0))
         Assert.StartsWith("Yasak Kombinasyonlar Listesi'ni ", Shown(1))
-        YskPrintKey(YskPrintForm.Command2, Keys.Escape)
+        Key(YskPrintForm.Command2, Keys.Escape)
         Assert.False(p.Visible)
     End Sub
 
@@ -341,31 +339,11 @@ End Class
 Friend Module ProhibitedHelpers
 
     Friend Function Ys2Open(ByVal ParamArray Records() As Short) As Form
-        If Records.Length > 0 Then
-            Dim N As Integer = FreeFile()
-            FileOpen(N, DataFile(".YS2"), OpenMode.Random, , , 2)
-            For i As Integer = 0 To Records.Length - 1
-                FilePut(N, Records(i), i + 1)
-            Next
-            FileClose(N)
-        End If
+        If Records.Length > 0 Then WriteShorts(".YS2", Records)
         Dim Main As Global.sl2005k.frmProhibit = Forms.frmProhibit
         Main.Show()
         Main.Command4.PerformClick()
         Return Ys2Form()
-    End Function
-
-    Friend Function Ys2Read() As Short()
-        Dim Result As New List(Of Short)
-        Dim V As Short
-        Dim N As Integer = FreeFile()
-        FileOpen(N, DataFile(".YS2"), OpenMode.Random, , , 2)
-        For i As Integer = 1 To CInt(FileLen(DataFile(".YS2")) \ 2)
-            FileGet(N, V, i)
-            Result.Add(V)
-        Next
-        FileClose(N)
-        Return Result.ToArray()
     End Function
 
     Friend Function Ys2Form() As Global.sl2005k.frmYasak2
@@ -403,9 +381,5 @@ Friend Module ProhibitedHelpers
 
     ''' <summary>A key pressed while a control of a window has the focus, as the keyboard delivers it:
     ''' the window sees it first only when its KeyPreview is set.</summary>
-    Friend Sub YskPrintKey(ByVal Target As Control, ByVal Key As Keys)
-        Dim M As Message = Message.Create(Target.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
-        GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {M})
-    End Sub
 
 End Module

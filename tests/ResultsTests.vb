@@ -1,7 +1,5 @@
 ' The results window (frmResults) on the .RES file and the repetition statistics (frmRep) for
 ' results, the combination list and the played columns.
-Imports System.IO
-Imports System.Reflection
 
 Public Class ResultsTests
 

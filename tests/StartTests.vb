@@ -1,5 +1,4 @@
 ' The program's start: the main window as My.Application creates it, and every window opening.
-Imports System.Reflection
 
 Public Class StartTests
 

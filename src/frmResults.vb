@@ -126,6 +126,13 @@ Friend Class frmResults
 	End Select
 	End Sub
 
+	' Other windows' statistics set Baslama and Bitis to their own file's count, so they are read
+	' back from the .RES file each time this window comes to the front.
+	Private Sub frmResults_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+		Baslama = 1
+		Bitis = FileLen("SKORLOTO.RES") / Len(Kolon)
+	End Sub
+
 	Private Sub frmResults_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 		For Q = 1 To 31

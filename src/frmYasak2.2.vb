@@ -30,7 +30,7 @@ Partial Friend Class frmYasak2
 		
 		For x = 1 To 49
 			' Only the x < y half of dual is saved and loaded, so both orders are checked.
-			If dual(AktifTop, x) = - 1 Or dual(x, AktifTop) = - 1 Then SetBallCell((x - 1))
+			If dual(AktifTop, x) <> 0 Or dual(x, AktifTop) <> 0 Then SetBallCell((x - 1))
 		Next 
 		
 	End Sub
@@ -70,7 +70,7 @@ Partial Friend Class frmYasak2
 		r = 1
 		For x = 1 To 48
 			For y = x + 1 To 49
-				If dual(x, y) = - 1 Then
+				If dual(x, y) <> 0 Then
 					' Each pair is stored as one Short, 50 * smaller ball + larger ball. For
 					' example, pair (3, 17) is stored as 167. Because the second ball never
 					' exceeds 49, the pair can be split back apart.

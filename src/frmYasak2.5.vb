@@ -52,7 +52,7 @@ Partial Friend Class frmYasak2
 				For i = 1 To 49
 					' A pair may be stored in either order, so both cells are checked. A ball is
 					' never listed as its own partner.
-					If (dual(n, i) = True Or dual(i, n) = True) And i <> n Then tmp = tmp & "," & i
+					If (dual(n, i) <> 0 Or dual(i, n) <> 0) And i <> n Then tmp = tmp & "," & i
 				Next 
 				ii = Len(tmp)
 				' Every non-empty list starts with a comma, so a length above 1 means at least one

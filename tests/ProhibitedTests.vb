@@ -90,6 +90,30 @@ Public Class ProhibitedTests
     End Sub
 
     <Fact>
+    Public Sub PairsSavedInTheWindowSurviveANewListThatAppliesThem()
+        Dim f As Form = Ys2Open()
+        Ys2Form.Command3.PerformClick() : Ys2Form.Command3.PerformClick()
+        Ys2Tick(Ys2Box(7))
+        Answering(Sub() Press(f, Keys.F2), "Yes")
+        Assert.Equal({157S}, ReadShorts(".YS2"))   ' 3-7
+        Dim Balls(50) As Short
+        Balls(0) = 12
+        For b As Short = 1 To 12 : Balls(b) = b : Next
+        WriteShorts(".DAT", Balls)
+        Dim Main As Global.sl2005k.frmProhibit = Forms.frmProhibit
+        Answering(Sub() Main.mnuLoadBalls.PerformClick(), "Yes", "OK")
+        Main.Check4.Checked = True
+        Answering(Sub() Main.mnuGenerateList.PerformClick(), "Yes")
+        Dim Rows As List(Of String) = ReadColumns(".LST")
+        Assert.NotEmpty(Rows)
+        Assert.DoesNotContain(Rows, Function(r) r.Split(","c).Contains("3") And r.Split(","c).Contains("7"))
+        Press(f, Keys.PageUp) : Press(f, Keys.PageDown)
+        Assert.True(Ys2Box(7).Checked)
+        Answering(Sub() Press(f, Keys.F2), "Yes")
+        Assert.Equal({157S}, ReadShorts(".YS2"))
+    End Sub
+
+    <Fact>
     Public Sub LoadBringsBackThePairsOfTheFile()
         Dim f As Form = Ys2Open(55)
         Press(f, Keys.F6)

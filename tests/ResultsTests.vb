@@ -216,6 +216,23 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
+    Public Sub ResultsWindowReadsItsCountBackAfterThePlayedColumnsStatistics()
+        WriteResults(Three)
+        WriteColumns(".OKL", {1, 2, 3, 4, 5, 6})
+        Dim Main As Global.sl2005k.frmProhibit = Forms.frmProhibit
+        Main.Show()
+        Main.Command6.PerformClick()
+        Dim f As Global.sl2005k.frmResults = Forms.frmResults
+        Main.mnuOKLRepetitions.PerformClick()
+        Press(Forms.frmRep, Keys.Escape)
+        Activated(f)
+        Press(f, Keys.End)
+        Assert.Equal("1,2,3,14,25,49", Boxes())
+        Press(f, Keys.F5)
+        Assert.EndsWith("SONUÇLAR : 1 - 3", Forms.frmRep.Text)
+    End Sub
+
+    <Fact>
     Public Sub ListAndPlayedColumnsGetNoSimilarityFiguresAndF4ComparesThemWithTheLastTwoResults()
         WriteResults(Three)
         WriteColumns(".LST", {7, 8, 9, 10, 11, 12}, {1, 2, 3, 14, 30, 31}, {1, 2, 13, 24, 40, 41}, {1, 2, 3, 14, 25, 48})

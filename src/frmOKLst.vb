@@ -111,10 +111,7 @@ Friend Class frmOKLst
 			ElseIf KeyCode = 122 Then  'F11
 				PlayingListHelp()
 			ElseIf KeyCode = 123 Then  'F12
-				If Dir("SKORLOTO.OKL") = "SKORLOTO.OKL" Then
-					RTYPE = 2 : Baslama = 1 : Bitis = CInt(FileLen("SKORLOTO.OKL") / Len(Kolon))
-					If Bitis > 0 Then frmRep.Show()
-				End If
+				frmProhibit.mnuOKLRepetitions.PerformClick()
 			End If
 			
 			' ShowPage runs after every other key, including F1 to F4, so additions, edits and

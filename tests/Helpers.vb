@@ -80,6 +80,17 @@ Friend Module Helpers
         Return Enumerable.Range(0, Bytes.Length \ 2).Select(Function(i) BitConverter.ToInt16(Bytes, 2 * i)).ToArray()
     End Function
 
+    ''' <summary>Writes the .DAT file and loads it through the main window's Toplar > load item.</summary>
+    Friend Sub LoadBalls(ByVal Balls() As Short, Optional ByVal Bankers() As Short = Nothing)
+        If Bankers Is Nothing Then Bankers = {}
+        Dim Records(50 + Bankers.Length) As Short
+        Records(0) = CShort(Balls.Length) : Balls.CopyTo(Records, 1)
+        Records(50) = CShort(Bankers.Length) : Bankers.CopyTo(Records, 51)
+        WriteShorts(".DAT", Records)
+        Dim Main As Global.sl2005k.frmProhibit = Forms.frmProhibit
+        Answering(Sub() Main.mnuLoadBalls.PerformClick(), "Yes", "OK")
+    End Sub
+
     ''' <summary>Raises a form's Activated: without a window manager on the test display the window
     ''' system never activates a form, so the activation it would deliver is raised here.</summary>
     Friend Sub Activated(ByVal Target As Form)

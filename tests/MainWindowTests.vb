@@ -10,16 +10,6 @@ Public Class MainWindowTests
         P.Show()
     End Sub
 
-    ''' <summary>Writes the .DAT file and loads it through Toplar > load.</summary>
-    Private Sub LoadBalls(ByVal Balls() As Short, Optional ByVal Bankers() As Short = Nothing)
-        If Bankers Is Nothing Then Bankers = {}
-        Dim Records(50 + Bankers.Length) As Short
-        Records(0) = CShort(Balls.Length) : Balls.CopyTo(Records, 1)
-        Records(50) = CShort(Bankers.Length) : Bankers.CopyTo(Records, 51)
-        WriteShorts(".DAT", Records)
-        Answering(Sub() P.mnuLoadBalls.PerformClick(), "Yes", "OK")
-    End Sub
-
     Private Function Range(ByVal First As Short, ByVal Last As Short) As Short()
         Return Enumerable.Range(First, Last - First + 1).Select(Function(i) CShort(i)).ToArray()
     End Function

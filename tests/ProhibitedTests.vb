@@ -96,12 +96,8 @@ Public Class ProhibitedTests
         Ys2Tick(Ys2Box(7))
         Answering(Sub() Press(f, Keys.F2), "Yes")
         Assert.Equal({157S}, ReadShorts(".YS2"))   ' 3-7
-        Dim Balls(50) As Short
-        Balls(0) = 12
-        For b As Short = 1 To 12 : Balls(b) = b : Next
-        WriteShorts(".DAT", Balls)
+        LoadBalls({1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12})
         Dim Main As Global.sl2005k.frmProhibit = Forms.frmProhibit
-        Answering(Sub() Main.mnuLoadBalls.PerformClick(), "Yes", "OK")
         Main.Check4.Checked = True
         Answering(Sub() Main.mnuGenerateList.PerformClick(), "Yes")
         Dim Rows As List(Of String) = ReadColumns(".LST")
@@ -402,8 +398,5 @@ Friend Module ProhibitedHelpers
     Friend Function Ysk6Rows() As List(Of String)
         Return Ysk6Form().Label1.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
     End Function
-
-    ''' <summary>A key pressed while a control of a window has the focus, as the keyboard delivers it:
-    ''' the window sees it first only when its KeyPreview is set.</summary>
 
 End Module

@@ -493,11 +493,12 @@ Friend Class frmBanko
 	End Sub
 	
 	''' <summary>
-	''' 0 and anything above 49 are blanked. Writing the number back turns "07" into "7". That write
-	''' raises TextChanged again, but the second pass gives the same text, so it stops there.
+	''' 0, negatives and anything above 49 are blanked. Writing the number back turns "07" into
+	''' "7". That write raises TextChanged again, but the second pass gives the same text, so it
+	''' stops there.
 	''' </summary>
 	Private Sub Text1_1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1_1.TextChanged
-		Textval = Val(Text1_1.Text)
+		Textval = Math.Max(0, Val(Text1_1.Text))
 		If Textval = 0 Or Textval > 49 Then
 			Text1_1.Text = ""
 		Else
@@ -517,7 +518,7 @@ Friend Class frmBanko
 	End Sub
 	
 	Private Sub Text1_2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1_2.TextChanged
-		Textval = Val(Text1_2.Text)
+		Textval = Math.Max(0, Val(Text1_2.Text))
 		If Textval = 0 Or Textval > 49 Then
 			Text1_2.Text = ""
 		Else
@@ -537,7 +538,7 @@ Friend Class frmBanko
 	End Sub
 	
 	Private Sub Text1_3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1_3.TextChanged
-		Textval = Val(Text1_3.Text)
+		Textval = Math.Max(0, Val(Text1_3.Text))
 		If Textval = 0 Or Textval > 49 Then
 			Text1_3.Text = ""
 		Else
@@ -557,7 +558,7 @@ Friend Class frmBanko
 	End Sub
 	
 	Private Sub Text1_4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1_4.TextChanged
-		Textval = Val(Text1_4.Text)
+		Textval = Math.Max(0, Val(Text1_4.Text))
 		If Textval = 0 Or Textval > 49 Then
 			Text1_4.Text = ""
 		Else
@@ -573,7 +574,7 @@ Friend Class frmBanko
 	End Sub
 	
 	Private Sub Text1_5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1_5.TextChanged
-		Textval = Val(Text1_5.Text)
+		Textval = Math.Max(0, Val(Text1_5.Text))
 		If Textval = 0 Or Textval > 49 Then
 			Text1_5.Text = ""
 		Else

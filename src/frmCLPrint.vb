@@ -54,6 +54,7 @@ Friend Class frmCLPrint
 		FileOpen(DosyaNo, "SKORLOTO.LST", OpenMode.Random, , , Len(Kolon))
 
 		If KLTDY = True Then
+			On Error GoTo WErr
 			WriteCombinationList()
 		Else
 			' Resume Next continues after the failing statement, so the list file is still closed
@@ -90,6 +91,11 @@ PErr:
 		Beep()
 		MsgBox("Printer hazır değil !", MsgBoxStyle.OkOnly, "! HATA !")
 		Resume Next
+
+WErr:
+		Beep()
+		MsgBox(Err.Description, MsgBoxStyle.OkOnly, "! HATA !")
+		Resume PrintEnd
 	End Sub
 
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
@@ -150,6 +156,7 @@ PErr:
 		DosyaNo = FreeFile
 
 		FileOpen(DosyaNo, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
+		Try
 
 		txtDocument = "< SKORLOTO 2005 Randomizer >" & NL & "6/49 Kombinasyon Listesi [ " & Now & " ]" & NL & NL
 
@@ -231,7 +238,9 @@ PErr:
 			Me.Text = " BYTE= " & KL
 		Next KL
 
-		FileClose(DosyaNo)
+		Finally
+			FileClose(DosyaNo)
+		End Try
 
 		Me.Text = " Kombinasyon Listesi"
 

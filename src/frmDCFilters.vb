@@ -433,10 +433,10 @@ Friend Class frmDCFilters
         ' The unfiltered list is backed up before it is replaced or deleted.
         FileCopy("SKORLOTO.LST", "SKORLOTO.OLD")
 
+        Me.Text = " SKORLOTO 2005.NET Kombinatör  [ u5.1 ]  © Kerem Aydın"
         If UygunKayit > 0 Then
             FileCopy("SKORLOTO.TMP", "SKORLOTO.LST")
             Kill("SKORLOTO.TMP")
-            Me.Text = " SKORLOTO 2005.NET Kombinatör  [ u5.1 ]  © Kerem Aydın"
 
             Beep()
             MsgBox(UygunKayit & " uygun kombinasyon 'SKORLOTO.LST' dosyasına kayıtlandı...", MsgBoxStyle.OkOnly, " SKORLOTO 2005.NET Kombinatör")

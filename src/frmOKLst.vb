@@ -218,13 +218,18 @@ Friend Class frmOKLst
 			Exit Sub
 		End If
 		Beep()
+		Dim EskiKayitNo As Integer = KayitNo
 		KayitNo = CInt(Val(InputBox("Silmek istediğiniz kolon numarasını girin.", "Oynanan Kolon SİLME", "0")))
-		If KayitNo <= 0 Or KayitNo > SonKayit Then Exit Sub
+		If KayitNo <= 0 Or KayitNo > SonKayit Then
+			KayitNo = EskiKayitNo
+			Exit Sub
+		End If
 		' Keeps the list as it was before the deletion in SKORLOTO.OLS; each deletion overwrites
 		' that copy.
 		FileCopy("SKORLOTO.OKL", "SKORLOTO.OLS")
 		If SonKayit = 1 And KayitNo = 1 Then
 			Kill("SKORLOTO.OKL")
+			Label1.Text = ""
 		Else
 			DosyaNo = FreeFile
 			FileOpen(DosyaNo, "SKORLOTO.OKL", OpenMode.Random, , , Len(Kolon))

@@ -136,6 +136,7 @@ L1:
 									LeftMargin, CurrentY, New StringFormat())
 
 				e.HasMorePages = False
+				TestPrintFont.Dispose()
 				Exit Sub
 			End If
 
@@ -144,6 +145,7 @@ L1:
 		' KayitNo already points at the first row of the next page.
 		e.HasMorePages = True
 		sayfa = sayfa + 1
+		TestPrintFont.Dispose()
 		
 	End Sub
 	

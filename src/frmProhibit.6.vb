@@ -559,6 +559,7 @@ Partial Friend Class frmProhibit
 Cikis:
 		Exit Sub
 Hata:
+		FileClose()
 		BitisZamani = DateTime.Now.ToString
 		Me.Text = " SKORLOTO 2005 Kombinatör  [ YASAKLAR & ZORUNLULUKLAR ]"
 		Beep()

@@ -422,6 +422,7 @@ Partial Friend Class frmProhibit
 BITIR:  Exit Sub
         ' HATA İŞLEME:
 Hata:   BitisZamani = Now.ToString
+        FileClose()
         Text = " SKORLOTO 2005 Kombinatör  [ YASAKLAR & ZORUNLULUKLAR ]"
         Beep()
         MsgBox("Hata oluştu !!!" & Chr(13) & Chr(13) & "Başlama Zamanı = " & BaslamaZamani & Chr(13) & "Hata Zamanı = " & BitisZamani, MsgBoxStyle.Exclamation, " SKORLOTO 2005.NET Kombinatör (u5.1) LİSTE ELEME")

@@ -27,6 +27,9 @@ Friend Class frmScores
 	End Sub
 	
 	Private Sub frmScores_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+        Static Gosterildi As Boolean
+        If Gosterildi Then Exit Sub
+        Gosterildi = True
 		Text2(0).Text = CStr(SN(0))
 		Text2(1).Text = CStr(SN(1))
 		Text2(2).Text = CStr(SN(2))
@@ -97,11 +100,15 @@ Friend Class frmScores
         ' This local ResultNo hides the form's field, so scanning never moves the browsed result.
         ' It first holds the best hit count, then counts the rows in each group.
         Dim ResultNo As Short
+        Dim i As Short
 
         For X = 0 To 5
             ' Val gives 0 for text that is not a number, so that cell fails the 1 to 49 check.
             Y = Val(Text2.Item(X).Text)
             If Y < 1 Or Y > 49 Then Call Beep() : MsgBox(Str(X + 1) & ". hücredeki top numarası GEÇERSİZ !... Düzeltin...", MsgBoxStyle.Exclamation, "! HATA !") : Call Text2(X).Focus() : Exit Sub
+            For i = 0 To X - 1
+                If SN(i) = Y Then Call Beep() : MsgBox(Str(X + 1) & ". hücredeki top numarası TEKRARLANIYOR !... Düzeltin...", MsgBoxStyle.Exclamation, "! HATA !") : Call Text2(X).Focus() : Exit Sub
+            Next i
             SN(X) = Y
         Next X
         DosyaNo = FreeFile()

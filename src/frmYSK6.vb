@@ -305,7 +305,7 @@ Friend Class frmYSK6
 					If Mid(Sayilar, R, 1) = "," Then
 						Sayi = Len(Sayilar)
 						If R < Sayi Then
-							Sayi = Val(Mid(Sayilar, R + 1, Sayi - R))
+							Sayi = Math.Max(Math.Min(Val(Mid(Sayilar, R + 1, Sayi - R)), 50), 0)
 							' A later number outside 1 to 49 is dropped silently, and so it does
 							' not count toward the six.
 							If (Sayi > 0 And Sayi < 50) Then tor(Sayi) = True
@@ -385,11 +385,13 @@ Friend Class frmYSK6
 		End If
 		'KayitNo = numara sor
 		Beep()
-		KayitNo = Val(InputBox("Silmek istediğiniz kolon numarasını girin.", "Yasak Altılı SİLME", "0"))
-		' KayitNo now holds the entered 1-based record number, not the page offset.
-		If KayitNo <= 0 Or KayitNo > SonKayit Then
+		YeniKayitNo = Val(InputBox("Silmek istediğiniz kolon numarasını girin.", "Yasak Altılı SİLME", "0"))
+		' YeniKayitNo holds the entered 1-based record number until it is checked. KayitNo then
+		' takes it in place of the page offset.
+		If YeniKayitNo <= 0 Or YeniKayitNo > SonKayit Then
 			Exit Sub
 		End If
+		KayitNo = YeniKayitNo
 		FileCopy("SKORLOTO.YSK", "SKORLOTO.YS6")
 		
 		'YÜKLE

@@ -154,6 +154,7 @@ Partial Friend Class frmYasak2
 	Private Sub DeleteYS2File()
 		Beep()
 		If MsgBox("'SKORLOTO.YS2' dosyasını silmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "SKORLOTO 2005 Kombinatör") = MsgBoxResult.Yes Then
+			If Dir("SKORLOTO.YS2", FileAttribute.Normal) <> "SKORLOTO.YS2" Then Beep() : Exit Sub
 			Kill("SKORLOTO.YS2")
 			Beep()
 			MsgBox("'SKORLOTO.YS2' dosyası silindi...", MsgBoxStyle.OKOnly, " SKORLOTO 2005 Kombinatör")

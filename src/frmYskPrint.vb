@@ -124,6 +124,7 @@ L1:
 
                 ' After the last line, signal that all the pages are printed.
                 e.HasMorePages = False
+                printFont.Dispose()
                 Exit Sub
             End If
         Loop
@@ -132,6 +133,7 @@ L1:
         e.HasMorePages = True
         ' Sayfa only increases when another page follows.
         sayfa += 1
+        printFont.Dispose()
     End Sub
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
@@ -177,11 +179,13 @@ L1:
 
     Private Sub WriteYskList()
         Dim LSet As Char
+        Dim TxtDosyaNo As Short = 0
+        Try
         ' Binary writes overwrite in place, so an older, longer SKORLOTO.TXT would keep its
         ' trailing bytes unless it is deleted first.
         If Dir("SKORLOTO.TXT") = "SKORLOTO.TXT" Then Kill("SKORLOTO.TXT")
         LenPSN = Len(CStr(SonKayit))
-        Dim TxtDosyaNo As Short = FreeFile()
+        TxtDosyaNo = FreeFile()
         FileOpen(TxtDosyaNo, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
 
         txtDocument = "< SKORLOTO 2005 Kombinatör >" + Chr(13) + Chr(10) + "Yasak Kombinasyonlar Listesi [ " & DateTime.Now & " ]" + _
@@ -263,6 +267,11 @@ L1:
         KayitNo = FileLen("SKORLOTO.TXT")
         Beep()
         MsgBox(Str(KayitNo) + " byte " + Chr(34) + "SKORLOTO.TXT" + Chr(34) + " dosyasına yazıldı.", MsgBoxStyle.OkOnly, "SKORLOTO 2005 Kombinatör")
+        Catch ex As Exception
+            If TxtDosyaNo > 0 Then FileClose(TxtDosyaNo)
+            Beep()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "! HATA !")
+        End Try
 
     End Sub
 

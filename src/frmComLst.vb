@@ -291,7 +291,7 @@ Friend Class frmComLst
         '
         ' Girilen sayıyı, anlamlıysa kullan
         ' Varsayılan değeri atayalım
-        CS = Val(SayiStr)
+        CS = Math.Max(Math.Min(Val(SayiStr), 50), 0)
         ' The first number must be 1 to 49, or the method does nothing even when later numbers are
         ' valid. For example, "0,5" or ",5" exits here.
         If CS <= 0 Or CS > 49 Then Exit Sub
@@ -315,7 +315,7 @@ Friend Class frmComLst
                 If CX < CS Then
                     ' Sayı karakteri varsa ele alalım
                     ' Bu sayı dışındaki sayı karakterlerini alalım
-                    CS = Val(Mid(SayiStr, CX + 1, CS - CX))
+                    CS = Math.Max(Math.Min(Val(Mid(SayiStr, CX + 1, CS - CX)), 50), 0)
                     ' A later number outside 1 to 49 is skipped without notice, and the remaining
                     ' numbers are still read.
                     If CS > 0 And CS < 50 Then
@@ -501,7 +501,7 @@ Friend Class frmComLst
         '
         ' Girilen sayıyı, anlamlıysa kullan
         ' Varsayılan değeri atayalım
-        CS = Val(SayiStr)
+        CS = Math.Max(Math.Min(Val(SayiStr), 50), 0)
         ' The first number must be 1 to 49, or the method does nothing even when later numbers are
         ' valid.
         If CS <= 0 Or CS > 49 Then Exit Sub
@@ -524,7 +524,7 @@ Friend Class frmComLst
                 If CX < CS Then
                     ' Sayı karakteri varsa ele alalım
                     ' Bu sayı dışındaki sayı karakterlerini alalım
-                    CS = Val(Mid(SayiStr, CX + 1, CS - CX))
+                    CS = Math.Max(Math.Min(Val(Mid(SayiStr, CX + 1, CS - CX)), 50), 0)
                     ' A later number outside 1 to 49 is skipped without notice.
                     If CS > 0 And CS < 50 Then
                         ' Ele alınması ile ilgili bilgiyi torbaya anlamlı ise kaydedelim. 
@@ -712,7 +712,7 @@ Friend Class frmComLst
         '
         ' Girilen sayıyı, anlamlıysa kullan
         ' Varsayılan değeri atayalım
-        CS = Val(SayiStr)
+        CS = Math.Max(Math.Min(Val(SayiStr), 50), 0)
         If CS <= 0 Or CS > 49 Then Exit Sub
         '
         ' Torbayı temizleyelim
@@ -731,7 +731,7 @@ Friend Class frmComLst
                 If CX < CS Then
                     ' Sayı karakteri varsa ele alalım
                     ' Bu sayı dışındaki sayı karakterlerini alalım
-                    CS = Val(Mid(SayiStr, CX + 1, CS - CX))
+                    CS = Math.Max(Math.Min(Val(Mid(SayiStr, CX + 1, CS - CX)), 50), 0)
                     If CS > 0 And CS < 50 Then
                         ' Ele alınması ile ilgili bilgiyi torbaya anlamlı ise kaydedelim. 
                         tor(CS) = -1

@@ -285,7 +285,7 @@ Friend Class frmOKLst
 TryAgain: 
 		' Val reads only the leading number, so an empty or cancelled entry gives 0 and ends the
 		' edit without saving, even on a retry.
-		Sayi = CType(Val(Sayilar), Short)
+		Sayi = CType(Math.Max(Math.Min(Val(Sayilar), 50), 0), Short)
 		'Number kontrolü başlıyor
 		If Sayi <= 0 Or Sayi > 49 Then Exit Sub
 		
@@ -302,7 +302,7 @@ TryAgain:
 				If Q < Sayi Then
 					' Val stops at the next comma, so this reads just the number after this comma;
 					' numbers outside 1..49 are dropped and surface only through the count check.
-					Sayi = CType(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), Short)
+					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), 50), 0), Short)
 					If Sayi > 0 And Sayi < 50 Then
 						tor(Sayi) = -1
 					End If
@@ -364,7 +364,7 @@ TryAgain:
 
         Sayilar = InputBox("Kolonda yer alacak 6 sayıyı aralarına virgül koyarak girin.", "Yeni Kolon")
 TryAgain: 
-		Sayi = CType(Val(Sayilar), Short)
+		Sayi = CType(Math.Max(Math.Min(Val(Sayilar), 50), 0), Short)
 		'Number kontrolü başlıyor
 		If Sayi <= 0 Or Sayi > 49 Then Exit Sub
 		
@@ -377,7 +377,7 @@ TryAgain:
 			If Mid(Sayilar, Q, 1) = "," Then
 				Sayi = CType(Len(Sayilar), Short)
 				If Q < Sayi Then
-					Sayi = CType(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), Short)
+					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), 50), 0), Short)
 					If Sayi > 0 And Sayi < 50 Then
 						tor(Sayi) = -1
 					End If

@@ -295,7 +295,7 @@ Friend Class frmYSK6
 		Sayilar = InputBox("Kolonda yer alacak 6 sayıyı aralarına virgül koyarak girin.", "Yasak Altılı Ekleme", "")
 		Do 
 			' Val reads only the leading number, up to the first comma.
-			Sayi = Val(Sayilar)
+			Sayi = Math.Max(Math.Min(Val(Sayilar), 50), 0)
 			If (Sayi > 0 And Sayi <= 49) Then
 				For R = 0 To 49
 					tor(R) = 0
@@ -459,7 +459,7 @@ Friend Class frmYSK6
 		FileClose(DosyaNo)
 		Sayilar = InputBox((KayitNo + 1) & " numaralı kolonda yer alacak 6 sayıyı aralarına virgül koyarak girin.", "Yasak Altılı Değişikliği", Sayilar)
 		Do 
-			Sayi = Val(Sayilar)
+			Sayi = Math.Max(Math.Min(Val(Sayilar), 50), 0)
 			If (Sayi > 0 And Sayi <= 49) Then
 				For R = 0 To 49
 					tor(R) = 0
@@ -469,7 +469,7 @@ Friend Class frmYSK6
 					If Mid(Sayilar, R, 1) = "," Then
 						Sayi = Len(Sayilar)
 						If R < Sayi Then
-							Sayi = Val(Mid(Sayilar, R + 1, Sayi - R))
+							Sayi = Math.Max(Math.Min(Val(Mid(Sayilar, R + 1, Sayi - R)), 50), 0)
 							If (Sayi > 0 And Sayi < 50) Then tor(Sayi) = True
 							R = R + 1
 						Else

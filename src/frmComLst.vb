@@ -191,6 +191,7 @@ Friend Class frmComLst
             Beep()      ' Sesli uyar
             '
             ' Kaçıncı kombinasyonu silmek istiyorsunuz?
+            Dim EskiKayitNo As Integer = KayitNo
             KayitNo = Val(InputBox("Silmek istediğiniz kolon numarasını girin.", "Kolon SİLME", "0"))
 
             ' The entered number is 1-based. A default "0", a cancelled box or text that is not a
@@ -205,6 +206,7 @@ Friend Class frmComLst
                     ' Listede sadece bir kombinasyon var ve o silinecek. Dosyanın kendisini siliyoruz.
                     '
                     Kill("SKORLOTO.LST")
+                    Label1.Text = ""
                     '   
                 Else
                     ' Listede silince birşey kalıyor. Dosya açılsın.
@@ -255,6 +257,8 @@ Friend Class frmComLst
                     '
                     KayitNo = KayitNo - 1
                 End If
+            Else
+                KayitNo = EskiKayitNo
             End If
 
         End If

@@ -310,6 +310,7 @@ WErr:
 				yPos = topMargin + (count * printFont.GetHeight(e.Graphics))
 				e.Graphics.DrawString(line, printFont, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat)
 				e.HasMorePages = False
+				printFont.Dispose()
 				Exit Sub
 			End If
 		End While
@@ -317,6 +318,7 @@ WErr:
 		' KayitNo already points at the next unprinted record, so the next page resumes there.
 		e.HasMorePages = True
 		sayfa += 1
+		printFont.Dispose()
 	End Sub
 	Private Function CombinationLineStr(ByVal C As Integer) As String
 		StrKayitNo = C

@@ -887,6 +887,7 @@ AfterSimLast62:
 
         'Sayfaya daha fazla veri yoksa e.HasMorePages özelliğini false yap.
         e.HasMorePages = False
+        font.Dispose()
 
     End Sub
 
@@ -958,6 +959,7 @@ AfterSimLast62:
         Next
         'Sayfaya daha fazla veri yoksa e.HasMorePages özelliğini false yap.
         e.HasMorePages = False
+        font.Dispose()
 
     End Sub
 
@@ -1021,6 +1023,7 @@ AfterSimLast62:
                 ' are not printed on paper.
                 If buyuk < 2 Then
                     e.HasMorePages = False
+                    font.Dispose()
                     Exit Sub
                 End If
                 ' After the last pair the scan drops one count level and restarts at (1,2). The
@@ -1041,6 +1044,7 @@ AfterSimLast62:
         ' The page number shown in the header is advanced here, after HasMorePages asks for
         ' another page.
         sayfa = sayfa + 1
+        font.Dispose()
 
     End Sub
 

@@ -840,11 +840,13 @@ Friend Class frmResults
                 YP = TopMargin + (count * f.GetHeight(e.Graphics))
                 e.Graphics.DrawString(s, f, System.Drawing.Brushes.Black, LeftMargin, YP, New System.Drawing.StringFormat())
                 e.HasMorePages = False
+                f.Dispose()
                 Exit Sub
             End If
         Loop
         e.HasMorePages = True
         sayfa = sayfa + 1
+        f.Dispose()
     End Sub
 
     Private Sub PrintResults()

@@ -197,6 +197,7 @@ L1:
 		Dim B As Char
 		
 		Dim DocumentFile As Short
+		Try
 		
 		' Binary mode does not truncate, so an older, longer file would otherwise keep its stale
 		' tail.
@@ -296,6 +297,11 @@ L1:
 		Beep()
 		
 		MsgBox(Str(KayitNo) & " byte " & Chr(34) & "SKORLOTO.TXT" & Chr(34) & " dosyasına yazıldı.",  , "SKORLOTO 2005 Kombinatör")
+		Catch ex As Exception
+			If DocumentFile > 0 Then FileClose(DocumentFile)
+			Beep()
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, "! HATA !")
+		End Try
 		
 	End Sub
 	

@@ -611,6 +611,7 @@ Friend Class frmResults
         Beep()
         If Bitis < 1 Then Exit Sub
         If MsgBox("Sonuç Listesi'ni SKORLOTO.TXT dosyasına yazdırmak istiyormusunuz ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "SKORLOTO 2005.NET Kombinatör") <> MsgBoxResult.Yes Then Exit Sub
+        Try
         ' Binary writes never shrink an existing file, so the old text is removed first.
         If Dir$("SKORLOTO.TXT") = "SKORLOTO.TXT" Then Kill("SKORLOTO.TXT")
         ResFileNo = FreeFile()
@@ -700,6 +701,12 @@ Friend Class frmResults
         T = FileLen("SKORLOTO.TXT")
         Beep()
         MsgBox(T & " byte ""SKORLOTO.TXT"" dosyasına yazıldı.", MsgBoxStyle.OkOnly, "SKORLOTO 2005.NET Kombinatör")
+        Catch ex As Exception
+            FileClose()
+            Me.Text = " 6/49 Sonuçları...  Kolon= " & RecordNo
+            Beep()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "! HATA !")
+        End Try
     End Sub
 
     Private Sub YeniSonuçEkleF1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YeniToolStripMenuItem.Click

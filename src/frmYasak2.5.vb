@@ -12,6 +12,7 @@ Partial Friend Class frmYasak2
 		Beep()
 		If MsgBox("Yasak İkilileri SKORLOTO.TXT dosyasına yazdırmak istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "SKORLOTO 2005.NET Kombinatör") = MsgBoxResult.Yes Then
 			B = vbNullChar
+			Try
 			' The report is opened in Binary mode and written byte by byte at fixed positions, so
 			' an older, longer report is deleted first. Otherwise its leftover tail would stay
 			' after the new text.
@@ -93,6 +94,12 @@ Partial Friend Class frmYasak2
 			Beep()
 			MsgBox(Str(DualsNum) & " byte ""SKORLOTO.TXT"" dosyasına yazıldı.", MsgBoxStyle.OKOnly, "SKORLOTO 2005.NET Kombinatör")
 			Text = " " & AktifTop & " ile yanyana gelmesi yasak olan toplar."
+			Catch ex As Exception
+				If FF > 0 Then FileClose(FF)
+				Text = " " & AktifTop & " ile yanyana gelmesi yasak olan toplar."
+				Beep()
+				MsgBox(ex.Message, MsgBoxStyle.OkOnly, "! HATA !")
+			End Try
 		End If
 	End Sub
 	

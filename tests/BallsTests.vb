@@ -140,7 +140,7 @@ Public Class BallsTests
         Dim Banko As Form = ShowBanko()
         Press(Banko, Keys.F6)
         Dim Box As TextBox = Forms.frmBanko.Text1_1
-        For Each Typed As String In {"0", "50", "x", "-"}
+        For Each Typed As String In {"0", "50", "x", "-", "-5"}
             Box.Text = Typed
             Assert.Equal("", Box.Text)
         Next

@@ -145,7 +145,7 @@ Public Class ComLstTests
     Public Sub F9DeletesOneColumn()
         WriteColumns(".LST", {1, 2, 3, 4, 5, 6}, {7, 8, 9, 10, 11, 12}, {13, 14, 15, 16, 17, 18})
         Dim f As Form = OpenList()
-        For Each Bad In {"0", "4", "x"}
+        For Each Bad In {"0", "4", "x", "-1"}
             Answering(Sub() Press(f, Keys.F9), Bad)
             Assert.Equal(3, ReadColumns(".LST").Count)
         Next
@@ -157,6 +157,7 @@ Public Class ComLstTests
         WriteColumns(".LST", {1, 2, 3, 4, 5, 6})
         Answering(Sub() Part(Of ToolStripMenuItem)(Forms.frmComLst, "ToolStripMenuItem9").PerformClick(), "1")
         Assert.False(File.Exists(DataFile(".LST")))
+        Assert.Empty(Lines())
     End Sub
 
     <Fact>

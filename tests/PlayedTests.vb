@@ -58,6 +58,8 @@ Public Class PlayedTests
         Dim L As Global.sl2005k.frmOKLst = OpenList()
         Answering(Sub() Press(L, Keys.F2), "1,2,3,4,5,49", "Yes")
         Assert.Equal("1,2,3,4,5,49", ReadColumns(".OKL")(0))
+        Answering(Sub() Press(L, Keys.F3), "-1")
+        Assert.Contains("Kolon - 1 :", L.Label1.Text)
         Answering(Sub() Press(L, Keys.F3), "2")
         Assert.Equal({"1,2,3,4,5,49", "13,14,15,16,17,18"}, ReadColumns(".OKL"))
         Assert.Equal(3, ReadColumns(".OLS").Count)
@@ -124,6 +126,16 @@ Public Class PlayedTests
         Dim Shown = Answering(Sub() S.Command1.PerformClick())
         Assert.Contains("1. hücredeki top numarası GEÇERSİZ", Shown(0))
         Assert.Contains("F1= Tara", Answering(Sub() Press(S, Keys.F10))(0))
+        ' A number typed twice is refused rather than counted twice.
+        For i = 0 To 5
+            S.Text2(CShort(i)).Text = CStr(Math.Min(i + 1, 5))
+        Next
+        Assert.Contains("6. hücredeki top numarası TEKRARLANIYOR", Answering(Sub() Press(S, Keys.F1)).Single())
+        ' The scan's listing stays when the window comes to the front again.
+        S._Text2_5.Text = "6"
+        Press(S, Keys.F1)
+        Activated(S)
+        Assert.Contains("1 kolona ikramiye isabet etti", S.Text1.Text)
     End Sub
 
     <Fact>

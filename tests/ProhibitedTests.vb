@@ -163,6 +163,7 @@ Public Class ProhibitedTests
         Dim Shown = Answering(Sub() Ys2Form.YS2SilMenuItem.PerformClick(), "Yes", "OK")
         Assert.False(File.Exists(DataFile(".YS2")))
         Assert.Equal(2, Shown.Count)
+        Assert.Single(Answering(Sub() Press(f, Keys.F4), "Yes"))
     End Sub
 
     <Fact>
@@ -224,6 +225,7 @@ Public Class ProhibitedTests
         Assert.StartsWith("Sayıları yanlış girdiniz!", Shown(1))
         Answering(Sub() Press(f, Keys.F1), "7,8,9,10,11,12", "No")
         Answering(Sub() Press(f, Keys.F1), "0,1,2,3,4,5")
+        Answering(Sub() Press(f, Keys.F1), "1,2,3,4,5,99999", "")
         Assert.Equal({"3,5,7,12,20,49", "1,2,3,4,5,6"}, ReadColumns(".YSK"))
         Assert.Equal(2, Ysk6Rows().Count)
     End Sub

@@ -274,35 +274,35 @@ Friend Class frmBanko
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		If KeyCode = 27 Then 'Escape
+		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Me.Close()
-		ElseIf KeyCode = 112 Then 'F1
+		ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then
 			Command1_Click(Command1, New System.EventArgs())
-		ElseIf KeyCode = 113 Then 'F2
+		ElseIf KeyCode = System.Windows.Forms.Keys.F2 Then
 			Command3_Click(Command3, New System.EventArgs())
-		ElseIf KeyCode = 114 Then 'F3
+		ElseIf KeyCode = System.Windows.Forms.Keys.F3 Then
 			Command4_Click(Command4, New System.EventArgs())
-		ElseIf KeyCode = 115 Then 'F4
+		ElseIf KeyCode = System.Windows.Forms.Keys.F4 Then
 			Option1.Checked = True
 			Option1_CheckedChanged(Option1, New System.EventArgs())
-		ElseIf KeyCode = 116 Then 'F5
+		ElseIf KeyCode = System.Windows.Forms.Keys.F5 Then
 			Option2.Checked = True
 			Option2_CheckedChanged(Option2, New System.EventArgs())
-		ElseIf KeyCode = 117 Then 'F6
+		ElseIf KeyCode = System.Windows.Forms.Keys.F6 Then
 			Option3.Checked = True
 			Option3_CheckedChanged(Option3, New System.EventArgs())
-		ElseIf KeyCode = 118 Then 'F7
+		ElseIf KeyCode = System.Windows.Forms.Keys.F7 Then
 			Option4.Checked = True
 			Option4_CheckedChanged(Option4, New System.EventArgs())
-		ElseIf KeyCode = 119 Then 'F8
+		ElseIf KeyCode = System.Windows.Forms.Keys.F8 Then
 			Option5.Checked = True
 			Option5_CheckedChanged(Option5, New System.EventArgs())
-		ElseIf KeyCode = 120 Then 'F9
+		ElseIf KeyCode = System.Windows.Forms.Keys.F9 Then
 			Option6.Checked = True
 			Option6_CheckedChanged(Option6, New System.EventArgs())
-		ElseIf KeyCode = 121 Then 'F10
+		ElseIf KeyCode = System.Windows.Forms.Keys.F10 Then
 			mnuFunctionKeys_Click(mnuFunctionKeys, New System.EventArgs())
-		ElseIf KeyCode = 122 Then 'F11
+		ElseIf KeyCode = System.Windows.Forms.Keys.F11 Then
 			mnuBankoNedir_Click(mnuBankoNedir, New System.EventArgs())
 		End If
 	End Sub

@@ -44,49 +44,49 @@ Friend Class frmOKLst
 		
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 27 Then 'ESC
+		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Me.Close()
-		ElseIf KeyCode = 40 Then  'DOWN
+		ElseIf KeyCode = System.Windows.Forms.Keys.Down Then
 			If KayitNo < SonKayit Then
 				KayitNo = KayitNo + 1
 			End If
 			ShowPage()
 		Else
-			If KeyCode = 38 Then  'UP
+			If KeyCode = System.Windows.Forms.Keys.Up Then
 				If KayitNo > 0 Then
 					KayitNo = KayitNo - 1
 				End If
-			ElseIf KeyCode = 33 Then  'PAGE UP
+			ElseIf KeyCode = System.Windows.Forms.Keys.PageUp Then
 				If KayitNo > 24 Then
 					KayitNo = KayitNo - 25
 				Else
 					KayitNo = 0
 				End If
-			ElseIf KeyCode = 35 Then  'END
+			ElseIf KeyCode = System.Windows.Forms.Keys.End Then
 				' The last page shows the final 25 records; with 24 or fewer the offset is left as
 				' is.
 				If SonKayit > 24 Then
 					KayitNo = SonKayit - 25
 				End If
-			ElseIf KeyCode = 36 Then  'HOME
+			ElseIf KeyCode = System.Windows.Forms.Keys.Home Then
 				KayitNo = 0
-			ElseIf KeyCode = 34 Or KeyCode = 13 Or KeyCode = 32 Then  'PAGE DOWN, ENTER, SPACE
+			ElseIf KeyCode = System.Windows.Forms.Keys.PageDown Or KeyCode = System.Windows.Forms.Keys.Return Or KeyCode = System.Windows.Forms.Keys.Space Then  'PAGE DOWN, ENTER, SPACE
 				' Needs at least 25 records from the top row; when exactly 25 remain, ShowPage
 				' pulls the offset back to the last full page.
 				If SonKayit - KayitNo > 24 Then
 					KayitNo = KayitNo + 25
 				End If
-			ElseIf KeyCode = 112 Then  'F1 - NEW
+			ElseIf KeyCode = System.Windows.Forms.Keys.F1 Then  'F1 - NEW
 				YeniKayitYap()
-			ElseIf KeyCode = 113 Then  'F2 - EDIT
+			ElseIf KeyCode = System.Windows.Forms.Keys.F2 Then  'F2 - EDIT
 				KayitYap()
-			ElseIf KeyCode = 114 Then  'F3 - DELETE
+			ElseIf KeyCode = System.Windows.Forms.Keys.F3 Then  'F3 - DELETE
 				KayitSil()
-			ElseIf KeyCode = 115 Then  'F4
+			ElseIf KeyCode = System.Windows.Forms.Keys.F4 Then
 				DeleteOKLFile()
-			ElseIf KeyCode = 116 Then  'F5 - Göster - İsabet İstatistikleri
+			ElseIf KeyCode = System.Windows.Forms.Keys.F5 Then  'F5 - Göster - İsabet İstatistikleri
 				frmScores.Show()
-			ElseIf KeyCode = 117 Then  'F6 - Yasak İkililer - Filtreleme
+			ElseIf KeyCode = System.Windows.Forms.Keys.F6 Then  'F6 - Yasak İkililer - Filtreleme
 				' F6 and F8 need at least one full record; a shorter file neither opens the window
 				' nor beeps.
 				If Dir("SKORLOTO.OKL") = "SKORLOTO.OKL" Then
@@ -96,9 +96,9 @@ Friend Class frmOKLst
 				Else
 					Beep()
 				End If
-			ElseIf KeyCode = 118 Then  'F7
+			ElseIf KeyCode = System.Windows.Forms.Keys.F7 Then
 				AddToYSKFile()
-			ElseIf KeyCode = 119 Then  'F8 - Printing
+			ElseIf KeyCode = System.Windows.Forms.Keys.F8 Then  'F8 - Printing
 				If Dir("SKORLOTO.OKL") = "SKORLOTO.OKL" Then
 					If FileLen("SKORLOTO.OKL") >= Len(Kolon) Then
 						frmOKPrint.Show()
@@ -106,11 +106,11 @@ Friend Class frmOKLst
 				Else
 					Beep()
 				End If
-			ElseIf KeyCode = 121 Then  'F10
+			ElseIf KeyCode = System.Windows.Forms.Keys.F10 Then
 				FunctionKeys()
-			ElseIf KeyCode = 122 Then  'F11
+			ElseIf KeyCode = System.Windows.Forms.Keys.F11 Then
 				PlayingListHelp()
-			ElseIf KeyCode = 123 Then  'F12
+			ElseIf KeyCode = System.Windows.Forms.Keys.F12 Then
 				frmProhibit.mnuOKLRepetitions.PerformClick()
 			End If
 			

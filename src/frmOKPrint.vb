@@ -157,18 +157,17 @@ L1:
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
-		' 27 is Escape, 112 is F1 and 121 is F10, which shows the key help.
-		If KeyCode = 27 Then
+		If KeyCode = System.Windows.Forms.Keys.Escape Then
 			Me.Close()
 			Return
 		End If
 		
-		If KeyCode = 112 Then
+		If KeyCode = System.Windows.Forms.Keys.F1 Then
 			Command1_Click(Command1, New System.EventArgs())
 			Return
 		End If
 		
-		If KeyCode = 121 Then
+		If KeyCode = System.Windows.Forms.Keys.F10 Then
 			Beep()
 			MsgBox("F1= Yaz/Bas" & Chr(13) & Chr(13) & "ESC= Kapat",  , " FONKSİYON TUŞLARI")
 			Return

@@ -46,7 +46,7 @@ Friend Class frmYSK6
 	Private Sub frmYSK6_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-			If KeyCode = 27 Then 'ESC tuş ise
+			If KeyCode = System.Windows.Forms.Keys.Escape Then 'ESC tuş ise
                 Close()
 			ElseIf KeyCode = System.Windows.Forms.Keys.Down Then 'Ok Tuşu Aşağı ise
 				' This can reach SonKayit. The ShowPage call below clamps it back.

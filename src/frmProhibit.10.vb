@@ -25,7 +25,7 @@ Partial Friend Class frmProhibit
         Next cnt
         If Hata Then
             Beep()
-            MsgBox(CStr(cnt) & ". kutudaki sayı geçerli değil! (Doğru girin!)", 48 + 0, "! HATA !")
+            MsgBox(CStr(cnt) & ". kutudaki sayı geçerli değil! (Doğru girin!)", MsgBoxStyle.Exclamation, "! HATA !")
             Select Case cnt
                 Case 1
                     Text3_0.Focus()
@@ -66,7 +66,7 @@ Partial Friend Class frmProhibit
 
             If Hata Then
                 Beep()
-                MsgBox(CStr(cnt) & ". kutudaki sayı " & CStr(y) & ". kutudaki ile aynı! (Değiştirin!)", 48 + 0, "! HATA !")
+                MsgBox(CStr(cnt) & ". kutudaki sayı " & CStr(y) & ". kutudaki ile aynı! (Değiştirin!)", MsgBoxStyle.Exclamation, "! HATA !")
                 Select Case cnt
                     Case 1
                         Text3_0.Focus()
@@ -149,9 +149,9 @@ Partial Friend Class frmProhibit
                     Next cnt
                     If tmp <> Banko(0) Then
                         Beep()
-                        ' Style 36 shows a question icon with Yes and No buttons. Any answer but
-                        ' Yes leaves before any file is opened, so nothing needs closing.
-                        If MsgBox("Test edilen kombinasyon banko koşuluna uymuyor!" & vbCr & vbCr & "Test (banko koşulu ihmal edilerek) devam etsin mi?", 36 + 0, "! DİKKAT !") <> MsgBoxResult.Yes Then
+                        ' Any answer but Yes leaves before any file is opened, so nothing needs
+                        ' closing.
+                        If MsgBox("Test edilen kombinasyon banko koşuluna uymuyor!" & vbCr & vbCr & "Test (banko koşulu ihmal edilerek) devam etsin mi?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "! DİKKAT !") <> MsgBoxResult.Yes Then
                             Exit Sub
                         End If
                     End If
@@ -168,7 +168,7 @@ Partial Friend Class frmProhibit
                 Next cnt
                 If tmp <> 6 Then
                     Beep()
-                    If MsgBox("Test edilen kombinasyondaki toplardan en az biri torbada yer almıyor!" & vbCr & vbCr & "Test (torba koşulu ihmal edilerek) devam etsin mi?", 36 + 0, "! DİKKAT !") <> MsgBoxResult.Yes Then
+                    If MsgBox("Test edilen kombinasyondaki toplardan en az biri torbada yer almıyor!" & vbCr & vbCr & "Test (torba koşulu ihmal edilerek) devam etsin mi?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "! DİKKAT !") <> MsgBoxResult.Yes Then
                         Exit Sub
                     End If
                 End If
@@ -362,10 +362,10 @@ Partial Friend Class frmProhibit
                 Kolon.Sayi6 = Numara(6)
                 If Conditions() Then
                     Beep()
-                    MsgBox("Test edilen Kombinasyon koşullara uygun." & vbCr & vbCr & "Sayı Toplamı= " & CStr(S(0)), 0 + 0, "! UYGUN !")
+                    MsgBox("Test edilen Kombinasyon koşullara uygun." & vbCr & vbCr & "Sayı Toplamı= " & CStr(S(0)), MsgBoxStyle.OkOnly, "! UYGUN !")
                 Else
                     Beep()
-                    MsgBox("Test edilen Kombinasyon koşullara uygun değil.", 0 + 0, "! UYGUN DEĞİL !")
+                    MsgBox("Test edilen Kombinasyon koşullara uygun değil.", MsgBoxStyle.OkOnly, "! UYGUN DEĞİL !")
                 End If
                 If SB > 0 Then
                     FileClose(SD)

@@ -528,7 +528,7 @@ L2:     Beep()
         SUMAVGC = SUMTOTAL / n
         ' M is the percentage of records kept, truncated: 80 of 100 records gives 80.
         M = Int(n * 100 / SUMCOUNT)
-        MsgBox("En Düşük TOPLAM = " & buyuk & Chr(13) & "En Yüksek TOPLAM = " & SUMMAXT & Chr(13) & Chr(13) & "Uç Olmayan Toplam Ortalaması = " & SUMAVGC & Chr(13) & Chr(13) & "NOT: İki uç toplam değeri ( " & SUMMIN & " ve " & SUMMAX & " ) dikkate alınmamıştır.", 0, "% " & M & " TOPLAM DEĞERLERİ [ Sonuç " & Baslama & " - " & Bitis & " için UÇ OLMAYAN Toplamlar ]")
+        MsgBox("En Düşük TOPLAM = " & buyuk & Chr(13) & "En Yüksek TOPLAM = " & SUMMAXT & Chr(13) & Chr(13) & "Uç Olmayan Toplam Ortalaması = " & SUMAVGC & Chr(13) & Chr(13) & "NOT: İki uç toplam değeri ( " & SUMMIN & " ve " & SUMMAX & " ) dikkate alınmamıştır.", MsgBoxStyle.OkOnly, "% " & M & " TOPLAM DEĞERLERİ [ Sonuç " & Baslama & " - " & Bitis & " için UÇ OLMAYAN Toplamlar ]")
         Exit Sub
     End Sub
 
@@ -709,9 +709,9 @@ AfterSimLast62:
         If SimY Then
             Beep()
             If RTYPE = 1 Then
-                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", 0, " Kombinasyonların Son Sonuçlarla Benzerlikleri")
+                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Kombinasyonların Son Sonuçlarla Benzerlikleri")
             Else
-                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", 0, " Oynananların Son Sonuçlarla Benzerlikleri")
+                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Oynananların Son Sonuçlarla Benzerlikleri")
             End If
         End If
         Exit Sub
@@ -1058,7 +1058,7 @@ AfterSimLast62:
 
     Private Sub FunctionKeys()
         Beep()
-        MsgBox("F1 = Tek Top Tekrar Sayılarını Bas" & Chr(13) & "F2 = İki Top (İkili) Tekrar Sayılarını Bas" & Chr(13) & "F3 = Toplam, Gurup Dağılımı ve Benzerlik Sayılarını bas" & Chr(13) & "F4 = Son 2 hafta sonucu ile benzerlikleri göster " & Chr(13) & "F5 = Uç olmayan toplam değerlerini göster" & Chr(13) & "F6 = Toplam limitlerini toplam filtreleri olarak kayıtla" & Chr(13) & Chr(13) & "F10 = Komut Tuşları / Yardım" & Chr(13) & Chr(13) & "ESC = Kapat", 0, " SKORLOTO 2005 Kombinatör")
+        MsgBox("F1 = Tek Top Tekrar Sayılarını Bas" & Chr(13) & "F2 = İki Top (İkili) Tekrar Sayılarını Bas" & Chr(13) & "F3 = Toplam, Gurup Dağılımı ve Benzerlik Sayılarını bas" & Chr(13) & "F4 = Son 2 hafta sonucu ile benzerlikleri göster " & Chr(13) & "F5 = Uç olmayan toplam değerlerini göster" & Chr(13) & "F6 = Toplam limitlerini toplam filtreleri olarak kayıtla" & Chr(13) & Chr(13) & "F10 = Komut Tuşları / Yardım" & Chr(13) & Chr(13) & "ESC = Kapat", MsgBoxStyle.OkOnly, " SKORLOTO 2005 Kombinatör")
     End Sub
     Private Sub FKeysMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FKeysMenuItem.Click
         FunctionKeys()
@@ -1106,7 +1106,7 @@ AfterSimLast62:
 
     Private Sub Program_Version()
         Beep()
-        MsgBox("SKORLOTO Uyarlama 7.1 KOMBİNATÖR Uyarlama 5.1 (SKORLOTO 2005.NET Kombinatör)", 0, "© Melvivik Tan [ Eylül 2006 ] www.solrera.org/skorloto/combinator.html")
+        MsgBox("SKORLOTO Uyarlama 7.1 KOMBİNATÖR Uyarlama 5.1 (SKORLOTO 2005.NET Kombinatör)", MsgBoxStyle.OkOnly, "© Melvivik Tan [ Eylül 2006 ] www.solrera.org/skorloto/combinator.html")
     End Sub
 
     Private Sub ToplamlarMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToplamlarMenuItem.Click

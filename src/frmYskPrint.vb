@@ -178,7 +178,7 @@ L1:
     Private txtDocument As String
 
     Private Sub WriteYskList()
-        Dim LSet As Char
+        Dim Karakter As Char
         Dim TxtDosyaNo As Short = 0
         Try
         ' Binary writes overwrite in place, so an older, longer SKORLOTO.TXT would keep its
@@ -202,8 +202,8 @@ L1:
         ' The upper bound is read once before the loop starts, so the header length stored in Q
         ' stays the limit even though Q becomes the counter.
         For Q = 1 To Q
-            LSet = Mid$(txtDocument, Q, 1)
-            FilePut(TxtDosyaNo, LSet, Q)
+            Karakter = Mid$(txtDocument, Q, 1)
+            FilePut(TxtDosyaNo, Karakter, Q)
             Text = " BYTE= " & Q
         Next Q
 
@@ -241,8 +241,8 @@ L1:
                 "  [" & StrSayi(0) & "]" + Chr(13) + Chr(10)
 
             For sonByte = 1 + Start To Start + Len(txtDocument)
-                LSet = Mid$(txtDocument, sonByte - Start, 1)
-                FilePut(TxtDosyaNo, LSet, sonByte)
+                Karakter = Mid$(txtDocument, sonByte - Start, 1)
+                FilePut(TxtDosyaNo, Karakter, sonByte)
             Next sonByte
             Text = " BYTE= " & sonByte
 
@@ -255,8 +255,8 @@ L1:
         txtDocument = Chr(13) + Chr(10) & "< Toplam " & SonKayit & " kolon. >" + Chr(13) + Chr(10)
 
         For sonByte = 1 + Start To Start + Len(txtDocument)
-            LSet = Mid$(txtDocument, sonByte - Start, 1)
-            FilePut(TxtDosyaNo, LSet, sonByte)
+            Karakter = Mid$(txtDocument, sonByte - Start, 1)
+            FilePut(TxtDosyaNo, Karakter, sonByte)
             Text = " BYTE= " & sonByte
         Next sonByte
 

@@ -32,7 +32,7 @@ Friend Class frmCLPrint
 			If MsgBox("Kombinasyon Listesi'ni printere bastırmak istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "SKORLOTO 2005 Randomizer") <> MsgBoxResult.Yes Then GoTo E03
 		End If
 
-		' This is the count of fixed-length records; for example, 1200 bytes of 12-byte records
+		' This is the count of fixed-length records; for example, 1600 bytes of 16-byte records
 		' gives 100.
 		SonKayit = FileLen("SKORLOTO.LST") / Len(Kolon)
 

@@ -32,7 +32,7 @@ Friend Class frmOKPrint
 		
 		FileOpen(DosyaNo, "SKORLOTO.OKL", OpenMode.Random, , , Len(Kolon))
 		
-		' Whole records in the file: a 700-byte file with 14-byte records gives 70.
+		' Whole records in the file: a 1120-byte file with 16-byte records gives 70.
 		SonKayit = FileLen("SKORLOTO.OKL") / Len(Kolon)
 		
 		If KLTDY = True Then

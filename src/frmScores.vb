@@ -76,7 +76,7 @@ Friend Class frmScores
         If Dir("SKORLOTO.RES", FileAttribute.Normal) = "SKORLOTO.RES" Then
             DosyaNo = FreeFile()
             FileOpen(DosyaNo, "SKORLOTO.RES", OpenMode.Random, , , Len(Kolon))
-            ' Record count is file length over record length. With 20-byte records, a 120-byte
+            ' Record count is file length over record length. With 16-byte records, a 96-byte
             ' file holds 6, and record 6 is the latest result.
             ResultNo = FileLen("SKORLOTO.RES") / Len(Kolon)
             If ResultNo < 1 Then FileClose(DosyaNo) : Exit Sub

@@ -168,14 +168,14 @@ Module Main
 		Next J
 
 		md = 1
-		For J = CType(1, Short) To CType(n - r, Short)
+		For J = CType(1, Short) To n - r
 			md = md * J
 		Next J
 
 		' r! is kept in a Short, which holds it only up to r=7 (5040).
 		my = 1
 		For J = CType(1, Short) To r
-			my = CType(my * J, Short)
+			my = my * J
 		Next J
 
 		CombinationCount = CType(cj / (md * my), Integer)

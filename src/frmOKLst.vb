@@ -155,7 +155,7 @@ Friend Class frmOKLst
 			For CS = 1 To SS
 				CX = KayitNo + CS
 				FileGet(DosyaNo, Kolon, CX)
-				CSUM = CType(Kolon.Sayi1 + Kolon.Sayi2 + Kolon.Sayi3 + Kolon.Sayi4 + Kolon.Sayi5 + Kolon.Sayi6, Short)
+				CSUM = Kolon.Sayi1 + Kolon.Sayi2 + Kolon.Sayi3 + Kolon.Sayi4 + Kolon.Sayi5 + Kolon.Sayi6
 				Sayilar = CX
 				LSTR = Len(Sayilar)
 				'Kolon numaralarını birbirlerine hizala
@@ -302,7 +302,7 @@ TryAgain:
 				If Q < Sayi Then
 					' Val stops at the next comma, so this reads just the number after this comma;
 					' numbers outside 1..49 are dropped and surface only through the count check.
-					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), 50), 0), Short)
+					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, Sayi - Q)), 50), 0), Short)
 					If Sayi > 0 And Sayi < 50 Then
 						tor(Sayi) = -1
 					End If
@@ -377,7 +377,7 @@ TryAgain:
 			If Mid(Sayilar, Q, 1) = "," Then
 				Sayi = CType(Len(Sayilar), Short)
 				If Q < Sayi Then
-					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, CType(Sayi - Q, Integer))), 50), 0), Short)
+					Sayi = CType(Math.Max(Math.Min(Val(Mid(Sayilar, Q + 1, Sayi - Q)), 50), 0), Short)
 					If Sayi > 0 And Sayi < 50 Then
 						tor(Sayi) = -1
 					End If

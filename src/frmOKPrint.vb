@@ -221,7 +221,7 @@ L1:
 		
 		' The upper bound is read once before the loop, so reusing Q as the counter is harmless.
 		For Q = 1 To Q
-			B = CStr(Mid(txtDocument, Q, 1))
+			B = Mid(txtDocument, Q, 1)
 			FilePut(DocumentFile, B, Q)
 			Me.Text = " BYTE= " & CStr(Q)
 		Next 
@@ -268,7 +268,7 @@ L1:
 			txtDocument = "Kolon " & StrKayitNo & " - " & StrSayi(1) & ", " & StrSayi(2) & ", " & StrSayi(3) & ", " & StrSayi(4) & ", " & StrSayi(5) & ", " & StrSayi(6) & "  [" & StrSayi(0) & "]" & Chr(13) & Chr(10)
 			
 			For FL = LT + 1 To LT + Len(txtDocument)
-				B = CStr(Mid(txtDocument, FL - LT, 1))
+				B = Mid(txtDocument, FL - LT, 1)
 				FilePut(DocumentFile, B, FL)
 			Next
 			
@@ -281,7 +281,7 @@ L1:
 		txtDocument = Chr(13) & Chr(10) & "< Toplam " & SonKayit & " kolon. >" & Chr(13) & Chr(10)
 
 		For FL = LT + 1 To LT + Len(txtDocument)
-			B = CStr(Mid(txtDocument, FL - LT, 1))
+			B = Mid(txtDocument, FL - LT, 1)
 			FilePut(DocumentFile, B, FL)
 			Me.Text = " BYTE= " & CStr(FL)
 		Next

@@ -518,7 +518,7 @@ Partial Friend Class frmProhibit
             Text1.Text = "21"
         ElseIf VB.Val(Text1.Text) > 279 Then
             Beep()
-            Text1.Text = CStr(21)
+            Text1.Text = "21"
         Else
             ' When this value exceeds Text2, Text2 is raised to match, so the lower end never sits
             ' above the other.

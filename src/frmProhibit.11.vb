@@ -30,7 +30,7 @@ Partial Friend Class frmProhibit
 			Text2.Text = "279"
 		ElseIf Val(Text2.Text) < 21 Then 
 			Beep()
-			Text2.Text = 279
+			Text2.Text = "279"
 		ElseIf Val(Text2.Text) < Val(Text1.Text) Then 
 			Beep()
 			Text1.Text = Text2.Text

@@ -279,7 +279,6 @@ L2:     Beep()
         For x = 1 To 49
             If tor(x) > buyuk Then buyuk = tor(x)
         Next
-        buyuk = buyuk
         ' Fills List1 from the highest count down, so equal counts stay in number order. Numbers
         ' that never appear follow with "Yok".
         Do Until buyuk < 1
@@ -315,7 +314,6 @@ L2:     Beep()
                 If dual(x, y) > buyuk Then buyuk = dual(x, y)
             Next y
         Next x
-        buyuk = buyuk
         ' The same count-descending listing for pairs, reading only the upper half of the
         ' symmetric table.
         Do Until buyuk < 1

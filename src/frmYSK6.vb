@@ -187,7 +187,6 @@ Friend Class frmYSK6
     End Sub
 	
 	Private Sub ShowPage()
-		Dim Kolon_Yeni As Main.LotoKolonu
 		
 		If Dir("SKORLOTO.YSK") = "SKORLOTO.YSK" Then
 		Else
@@ -233,41 +232,41 @@ Friend Class frmYSK6
                 End While
                 Label1.Text = Label1.Text & "Kolon - " & Sayilar & " :  "
                 If Kolon.Sayi1 < 10 Then
-                    Sayilar = "0" & CInt(Kolon.Sayi1)
+                    Sayilar = "0" & Kolon.Sayi1
                 Else
-                    Sayilar = CInt(Kolon.Sayi1)
+                    Sayilar = CStr(Kolon.Sayi1)
                 End If
                 If Kolon.Sayi2 < 10 Then
-                    Sayilar = Sayilar & "  0" & CInt(Kolon.Sayi2)
+                    Sayilar = Sayilar & "  0" & Kolon.Sayi2
                 Else
-                    Sayilar = Sayilar & "  " & CInt(Kolon.Sayi2)
+                    Sayilar = Sayilar & "  " & Kolon.Sayi2
                 End If
                 If Kolon.Sayi3 < 10 Then
-                    Sayilar = Sayilar & "  0" & CInt(Kolon.Sayi3)
+                    Sayilar = Sayilar & "  0" & Kolon.Sayi3
                 Else
-                    Sayilar = Sayilar & "  " & CInt(Kolon.Sayi3)
+                    Sayilar = Sayilar & "  " & Kolon.Sayi3
                 End If
                 If Kolon.Sayi4 < 10 Then
-                    Sayilar = Sayilar & "  0" & CInt(Kolon.Sayi4)
+                    Sayilar = Sayilar & "  0" & Kolon.Sayi4
                 Else
-                    Sayilar = Sayilar & "  " & CInt(Kolon.Sayi4)
+                    Sayilar = Sayilar & "  " & Kolon.Sayi4
                 End If
                 If Kolon.Sayi5 < 10 Then
-                    Sayilar = Sayilar & "  0" & CInt(Kolon.Sayi5)
+                    Sayilar = Sayilar & "  0" & Kolon.Sayi5
                 Else
-                    Sayilar = Sayilar & "  " & CInt(Kolon.Sayi5)
+                    Sayilar = Sayilar & "  " & Kolon.Sayi5
                 End If
                 If Kolon.Sayi6 < 10 Then
-                    Sayilar = Sayilar & "  0" & CInt(Kolon.Sayi6)
+                    Sayilar = Sayilar & "  0" & Kolon.Sayi6
                 Else
-                    Sayilar = Sayilar & "  " & CInt(Kolon.Sayi6)
+                    Sayilar = Sayilar & "  " & Kolon.Sayi6
                 End If
                 ' A sum below 100 is padded to three digits. For example, 1+2+3+4+5+6 shows as
                 ' "[021]".
                 If CSUM < 100 Then
-                    Sayilar = Sayilar & "   [0" & CInt(CSUM) & "]"
+                    Sayilar = Sayilar & "   [0" & CSUM & "]"
                 Else
-                    Sayilar = Sayilar & "   [" & CInt(CSUM) & "]"
+                    Sayilar = Sayilar & "   [" & CSUM & "]"
                 End If
                 Label1.Text = Label1.Text & Sayilar & vbCrLf
             Next
@@ -375,7 +374,6 @@ Friend Class frmYSK6
 	''' </summary>
 	Private Sub KayitSil()
 		'Kolon Numarasına Göre Dosya Positionint Değeri Okunacak Sayıyı Kapsar
-        Dim YeniKolon As Main.LotoKolonu
 		
 		If Dir("SKORLOTO.YSK") = "SKORLOTO.YSK" Then
 			SonKayit = FileLen("SKORLOTO.YSK") / Len(Kolon)
@@ -443,7 +441,6 @@ Friend Class frmYSK6
 		' GİRİŞ VERİLERİ EKRANA YAZDIRILIYOR
 		' GİRİLEN SAYILARIN UYGUNLUĞU KONTROL EDİLİYOR
 		
-        Dim YeniKolon As Main.LotoKolonu
 		
 		' DOSYANIN SON KAYIT NUMARASI VERİLİYOR
 		DosyaNo = FreeFile

@@ -17,7 +17,7 @@ Partial Friend Class frmYasak2
 			' an older, longer report is deleted first. Otherwise its leftover tail would stay
 			' after the new text.
 			If Dir("SKORLOTO.TXT", FileAttribute.Normal) = "SKORLOTO.TXT" Then Kill("SKORLOTO.TXT")
-			FF = CShort(FreeFile())
+			FF = FreeFile()
 			FileOpen(FF, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
 			
 			tmp = "< SKORLOTO 2005.NET Kombinatör >" & vbCrLf & "Yasak İkililer [ " & Now & " ]" & vbCrLf
@@ -27,7 +27,7 @@ Partial Friend Class frmYasak2
 			' The loop counter reuses DualsNum, which ends one past the header length. That is why
 			' the length is saved in n and restored afterwards as the running write position.
 			For DualsNum = 1 To DualsNum
-				B = CChar(Mid(tmp, DualsNum, 1))
+				B = Mid(tmp, DualsNum, 1)
 				FilePut(FF, B, DualsNum)
 				Text = " BYTE= " & DualsNum
 			Next 
@@ -43,7 +43,7 @@ Partial Friend Class frmYasak2
 				' Positions continue from the bytes already written. Subtracting DualsNum maps
 				' them back to characters 1..ii of tmp.
 				For i = DualsNum + 1 To DualsNum + ii
-					B = CChar(Mid(tmp, i - DualsNum, 1))
+					B = Mid(tmp, i - DualsNum, 1)
 					FilePut(FF, B, i)
 				Next 
 				DualsNum = DualsNum + ii
@@ -65,7 +65,7 @@ Partial Friend Class frmYasak2
 						' Reading starts at character 2, which drops the leading comma. For
 						' example, ",7,12" plus CRLF gives 7 characters, and 6 bytes "7,12"+CRLF
 						' are written.
-						B = CChar(Mid(tmp, i + 1 - DualsNum, 1))
+						B = Mid(tmp, i + 1 - DualsNum, 1)
 						FilePut(FF, B, i)
 					Next 
 					DualsNum = DualsNum + ii

@@ -140,8 +140,8 @@ Module Main
 	''' </summary>
 	Function CombinationCount(ByRef n As Short, ByRef r As Short) As Integer
 
-		Dim cj, md As Double
-		Dim my As Short
+		Dim NFaktoriyel, NRFaktoriyel As Double
+		Dim RFaktoriyel As Short
 		Dim J As Short
 
 		' The shortest combination
@@ -162,23 +162,23 @@ Module Main
 			Exit Function
 		End If
 
-		cj = 1
+		NFaktoriyel = 1
 		For J = CType(1, Short) To n
-			cj = cj * J
+			NFaktoriyel = NFaktoriyel * J
 		Next J
 
-		md = 1
+		NRFaktoriyel = 1
 		For J = CType(1, Short) To n - r
-			md = md * J
+			NRFaktoriyel = NRFaktoriyel * J
 		Next J
 
 		' r! is kept in a Short, which holds it only up to r=7 (5040).
-		my = 1
+		RFaktoriyel = 1
 		For J = CType(1, Short) To r
-			my = my * J
+			RFaktoriyel = RFaktoriyel * J
 		Next J
 
-		CombinationCount = CType(cj / (md * my), Integer)
+		CombinationCount = CType(NFaktoriyel / (NRFaktoriyel * RFaktoriyel), Integer)
 
 	End Function
 
@@ -204,7 +204,7 @@ Module Main
 	Public SP(22), dg4x(7), dg3x(7), dg2x(7), dg1x(7), dg0x(7) As Short
 	Public S2H(12), sum(3) As Short
 	Public MinRep1, MinRep2 As Short
-	Public MutluSozer, B25, SRK, OGS, S2HB, SH As Boolean
+	Public Level2Filtre, B25, SRK, OGS, S2HB, SH As Boolean
 	Public SP2N, SP3N As Short
 	Public SHSF, SAAO, STAO, ASZ As Boolean
 	Public OGDF, DFEC2, SEA3B As Boolean

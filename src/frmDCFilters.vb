@@ -57,7 +57,7 @@ Friend Class frmDCFilters
     ''' Returns True only if SM passes every ticked filter. The first failing filter ends the check.
     ''' </summary>
     Private Function IsProper() As Boolean
-        Dim __Sayi As Short, __ayni_sayi As Short, __istenmesin_JokSayi As Short
+        Dim Carpan As Short, Adim As Short, Uzaklik As Short
 
         ' These arrays are local, so the counts start at zero for every combination.
         Dim Gurup(4) As Short, KacarSayi(4) As Short, Fark(15) As Short
@@ -69,37 +69,37 @@ Friend Class frmDCFilters
         If (Check2.Checked = True) Then
             ' Step 1, then step 2: from each start, count later numbers that continue SM(x)+d,
             ' SM(x)+2d and so on. A second hit means three numbers in a row, e.g. 5,6,7 or 4,6,8.
-            For __ayni_sayi = 1 To 2
+            For Adim = 1 To 2
                 ' Starts stop at 4 because a run of three needs two later numbers.
                 For x = 1 To 4 ' başlangıç sayısı
-                    __istenmesin_JokSayi = __ayni_sayi
+                    Uzaklik = Adim
                     z = 0
                     For y = x + 1 To 6
-                        If SM(y) = SM(x) + __istenmesin_JokSayi Then
+                        If SM(y) = SM(x) + Uzaklik Then
                             z = z + 1 : If z > 1 Then IsProper = False : Exit Function
-                            __istenmesin_JokSayi = __istenmesin_JokSayi + __ayni_sayi
+                            Uzaklik = Uzaklik + Adim
                         End If
                     Next y
                 Next x
-            Next __ayni_sayi
+            Next Adim
         End If
 
         If (Check3.Checked = True) Then
 
             ' 3 ikilinin veya 4 topun sayı farkı 16 topta aynı olmasın
-            For __istenmesin_JokSayi = 1 To 16
+            For Uzaklik = 1 To 16
                 ' z counts pairs with exactly this difference, and a third pair fails. For
                 ' example, 3,10,17,24 has three pairs 7 apart. Differences above 16 are not
                 ' checked.
                 z = 0
                 For x = 1 To 5
                     For y = x + 1 To 6
-                        If SM(y) - SM(x) = __istenmesin_JokSayi Then
+                        If SM(y) - SM(x) = Uzaklik Then
                             z = z + 1 : If z > 2 Then IsProper = False : Exit Function
                         End If
                     Next y
                 Next x
-            Next __istenmesin_JokSayi
+            Next Uzaklik
         End If
 
         If (Check4.Checked = True) Then
@@ -109,11 +109,11 @@ Friend Class frmDCFilters
                 ' This looks for SM(x), 2*SM(x) and 4*SM(x) among later numbers, so 3,6,12 fails.
                 ' The whole check is skipped when the smallest number is 13 or more.
                 For x = 1 To 4
-                    z = 0 : __Sayi = 2
+                    z = 0 : Carpan = 2
                     For y = x + 1 To 6
-                        If SM(y) = __Sayi * SM(x) Then
+                        If SM(y) = Carpan * SM(x) Then
                             z = z + 1 : If z > 1 Then IsProper = False : Exit Function
-                            __Sayi = 2 * __Sayi
+                            Carpan = 2 * Carpan
                         End If
                     Next y
                 Next x
@@ -127,11 +127,11 @@ Friend Class frmDCFilters
                 ' This is the same search with ratio 3, so 2,6,18 fails. It is skipped when the
                 ' smallest number is 6 or more.
                 For x = 1 To 4
-                    z = 0 : __Sayi = 3
+                    z = 0 : Carpan = 3
                     For y = x + 1 To 6
-                        If SM(y) = __Sayi * SM(x) Then
+                        If SM(y) = Carpan * SM(x) Then
                             z = z + 1 : If z > 1 Then IsProper = False : Exit Function
-                            __Sayi = 3 * __Sayi
+                            Carpan = 3 * Carpan
                         End If
                     Next y
                 Next x
@@ -214,13 +214,14 @@ Friend Class frmDCFilters
             Fark(10) = SM(4) - SM(3) : Fark(11) = SM(5) - SM(3) : Fark(12) = SM(6) - SM(3)
             Fark(13) = SM(5) - SM(4) : Fark(14) = SM(6) - SM(4)
             Fark(15) = SM(6) - SM(5)
-            ' __istenmesin_JokSayi is reused here as the count of differences from 10 to 19.
-            __Sayi = 0 : __istenmesin_JokSayi = 0
+            ' Carpan and Uzaklik are reused here as the counts of differences up to 5 and from 10
+            ' to 19.
+            Carpan = 0 : Uzaklik = 0
             For z = 1 To 15
-                If Fark(z) <= 5 Then __Sayi = __Sayi + 1
-                If Fark(z) > 9 And Fark(z) < 20 Then __istenmesin_JokSayi = __istenmesin_JokSayi + 1
+                If Fark(z) <= 5 Then Carpan = Carpan + 1
+                If Fark(z) > 9 And Fark(z) < 20 Then Uzaklik = Uzaklik + 1
             Next z
-            If __Sayi < 2 Or __istenmesin_JokSayi = 0 Then IsProper = False : Exit Function
+            If Carpan < 2 Or Uzaklik = 0 Then IsProper = False : Exit Function
         End If
 
         If Check10.Checked = True Then

@@ -83,23 +83,23 @@ L1:
 		Dim TopMargin As Single
 		Dim CurrentY As Single
 		Dim PrintString As String
-		Dim TestPrintFont As Font
+		Dim printFont As Font
 		Dim LinesPerPage As Single = 0
 		LeftMargin = e.MarginBounds.Left
 		TopMargin = e.MarginBounds.Top
 		PrintString = Nothing
-		TestPrintFont = New Font("Microsoft Sans Serif", 11)
+		printFont = New Font("Microsoft Sans Serif", 11)
 		LinesPerPage = e.MarginBounds.Height / _
-			TestPrintFont.GetHeight(e.Graphics)
+			printFont.GetHeight(e.Graphics)
 		
 		If sayfa = 1 Then
 			PrintString = "< SKORLOTO 2005.NET Kombinatör >"
 			CurrentY = TopMargin
-			e.Graphics.DrawString(PrintString, TestPrintFont, _
+			e.Graphics.DrawString(PrintString, printFont, _
 				 Brushes.Black, LeftMargin, CurrentY, _
 				 New StringFormat())
 			PrintString = "Oynanan Kolonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa 1"
-			CurrentY = TopMargin + (2 * TestPrintFont.GetHeight(e.Graphics))
+			CurrentY = TopMargin + (2 * printFont.GetHeight(e.Graphics))
 			count = 4
 		Else
 			PrintString = "Oynanan Kolonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa " & sayfa
@@ -107,7 +107,7 @@ L1:
 			count = 2
 		End If
 		
-		e.Graphics.DrawString(PrintString, TestPrintFont, _
+		e.Graphics.DrawString(PrintString, printFont, _
 			 Brushes.Black, LeftMargin, CurrentY, _
 			 New StringFormat())
 		
@@ -115,9 +115,9 @@ L1:
 			
 			PrintString = CombinationLineStr(KayitNo)
 			CurrentY = TopMargin + _
-				 (count * TestPrintFont.GetHeight(e.Graphics))
+				 (count * printFont.GetHeight(e.Graphics))
 			e.Graphics.DrawString(PrintString, _
-								TestPrintFont, Brushes.Black, _
+								printFont, Brushes.Black, _
 								LeftMargin, CurrentY, New StringFormat())
 
 			count = count + 1
@@ -130,13 +130,13 @@ L1:
 				count = count + 1
 				PrintString = "< Toplam " & SonKayit & " kolon. >"
 				CurrentY = TopMargin + _
-						 (count * TestPrintFont.GetHeight(e.Graphics))
+						 (count * printFont.GetHeight(e.Graphics))
 				e.Graphics.DrawString(PrintString, _
-									TestPrintFont, Brushes.Black, _
+									printFont, Brushes.Black, _
 									LeftMargin, CurrentY, New StringFormat())
 
 				e.HasMorePages = False
-				TestPrintFont.Dispose()
+				printFont.Dispose()
 				Exit Sub
 			End If
 
@@ -145,7 +145,7 @@ L1:
 		' KayitNo already points at the first row of the next page.
 		e.HasMorePages = True
 		sayfa = sayfa + 1
-		TestPrintFont.Dispose()
+		printFont.Dispose()
 		
 	End Sub
 	

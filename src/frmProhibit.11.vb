@@ -42,7 +42,7 @@ Partial Friend Class frmProhibit
 	''' result at its default False, which rejects the combination.
 	''' </summary>
 	Private Function Level2Filtering() As Boolean
-		Dim MyAY As Short
+		Dim Grup As Short
 		Dim GS() As Short
 		
 		Dim I2 As Short
@@ -154,18 +154,18 @@ Partial Friend Class frmProhibit
 			
 			' Int(n / 10) gives the tens group, 0..4 for numbers up to 49; a larger number would
 			' index past GCURR and GS. Example: 5, 12, 18, 27, 33, 41 gives counts 1, 2, 1, 1, 1.
-			MyAY = Int(Numara(1) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
-			MyAY = Int(Numara(2) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
-			MyAY = Int(Numara(3) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
-			MyAY = Int(Numara(4) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
-			MyAY = Int(Numara(5) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
-			MyAY = Int(Numara(6) / 10)
-			GCURR(MyAY) = GCURR(MyAY) + 1
+			Grup = Int(Numara(1) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
+			Grup = Int(Numara(2) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
+			Grup = Int(Numara(3) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
+			Grup = Int(Numara(4) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
+			Grup = Int(Numara(5) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
+			Grup = Int(Numara(6) / 10)
+			GCURR(Grup) = GCURR(Grup) + 1
 			
 			For I2 = 1 To SB
 				GS(0) = 0
@@ -174,18 +174,18 @@ Partial Friend Class frmProhibit
 				GS(3) = 0
 				GS(4) = 0
 				FileGet(SD, Kolon, I2)
-				MyAY = Int(Kolon.Sayi1 / 10)
-				GS(MyAY) = GS(MyAY) + 1
-				MyAY = Int(Kolon.Sayi2 / 10)
-				GS(MyAY) = GS(MyAY) + 1
-				MyAY = Int(Kolon.Sayi3 / 10)
-				GS(MyAY) = GS(MyAY) + 1
-				MyAY = Int(Kolon.Sayi4 / 10)
-				GS(MyAY) = GS(MyAY) + 1
-				MyAY = Int(Kolon.Sayi5 / 10)
-				GS(MyAY) = GS(MyAY) + 1
-				MyAY = Int(Kolon.Sayi6 / 10)
-				GS(MyAY) = GS(MyAY) + 1
+				Grup = Int(Kolon.Sayi1 / 10)
+				GS(Grup) = GS(Grup) + 1
+				Grup = Int(Kolon.Sayi2 / 10)
+				GS(Grup) = GS(Grup) + 1
+				Grup = Int(Kolon.Sayi3 / 10)
+				GS(Grup) = GS(Grup) + 1
+				Grup = Int(Kolon.Sayi4 / 10)
+				GS(Grup) = GS(Grup) + 1
+				Grup = Int(Kolon.Sayi5 / 10)
+				GS(Grup) = GS(Grup) + 1
+				Grup = Int(Kolon.Sayi6 / 10)
+				GS(Grup) = GS(Grup) + 1
 				Tekrar = 0
 				For I3 = 0 To 4
 					If GCURR(I3) = GS(I3) Then
@@ -316,19 +316,19 @@ Partial Friend Class frmProhibit
 	''' </summary>
 	Private Function SimilarityCheck() As Boolean
 		' Indexed directly by number value, so every number must lie in 0..49.
-		Dim MyAY(49) As Boolean
+		Dim Secili(49) As Boolean
 		Dim Excluded As Boolean
 		Excluded = False
 		
 		Dim I2 As Short
 		Dim Remaining As Short
 		
-		MyAY(Numara(1)) = True
-		MyAY(Numara(2)) = True
-		MyAY(Numara(3)) = True
-		MyAY(Numara(4)) = True
-		MyAY(Numara(5)) = True
-		MyAY(Numara(6)) = True
+		Secili(Numara(1)) = True
+		Secili(Numara(2)) = True
+		Secili(Numara(3)) = True
+		Secili(Numara(4)) = True
+		Secili(Numara(5)) = True
+		Secili(Numara(6)) = True
 		' Remaining counts candidate numbers not yet matched, so a record rejects once it shares 6
 		' - Res5 numbers. Example: Res5 = 2 rejects any record sharing four or more numbers. A
 		' negative value skips the check.
@@ -337,37 +337,37 @@ Partial Friend Class frmProhibit
 			For C = 1 To SB
 				Remaining = 6
 				FileGet(SD, Kolon, C)
-				If MyAY(Kolon.Sayi1) Then
+				If Secili(Kolon.Sayi1) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi2) Then
+				If Secili(Kolon.Sayi2) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi3) Then
+				If Secili(Kolon.Sayi3) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi4) Then
+				If Secili(Kolon.Sayi4) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi5) Then
+				If Secili(Kolon.Sayi5) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi6) Then
+				If Secili(Kolon.Sayi6) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res5 Then
 						Exit Function
@@ -382,37 +382,37 @@ Partial Friend Class frmProhibit
 			For B = 1 To OB
 				Remaining = 6
 				FileGet(OD, Kolon, B)
-				If MyAY(Kolon.Sayi1) Then
+				If Secili(Kolon.Sayi1) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi2) Then
+				If Secili(Kolon.Sayi2) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi3) Then
+				If Secili(Kolon.Sayi3) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi4) Then
+				If Secili(Kolon.Sayi4) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi5) Then
+				If Secili(Kolon.Sayi5) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi6) Then
+				If Secili(Kolon.Sayi6) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res4 Then
 						Exit Function
@@ -425,37 +425,37 @@ Partial Friend Class frmProhibit
 			For B = 1 To D
 				Remaining = 6
 				FileGet(A, Kolon, B)
-				If MyAY(Kolon.Sayi1) Then
+				If Secili(Kolon.Sayi1) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi2) Then
+				If Secili(Kolon.Sayi2) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi3) Then
+				If Secili(Kolon.Sayi3) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi4) Then
+				If Secili(Kolon.Sayi4) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi5) Then
+				If Secili(Kolon.Sayi5) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function
 					End If
 				End If
-				If MyAY(Kolon.Sayi6) Then
+				If Secili(Kolon.Sayi6) Then
 					Remaining = Remaining - 1
 					If Remaining <= Res3 Then
 						Exit Function

@@ -301,10 +301,10 @@ Partial Friend Class frmProhibit
 		If Check6_6.Checked = True Then SPTC = SPTC + 32
 		If Check6_7.Checked = True Then SPTC = SPTC + 64
 		
-		' MutluSozer is True when any of these boxes is checked. When none is checked, every flag
+		' Level2Filtre is True when any of these boxes is checked. When none is checked, every flag
 		' they control is cleared together.
 		If Check2_1.Checked = True Or Check2_2.Checked = True Or Check2_3.Checked = True Or Check2_4.Checked = True Or Check2_5.Checked = True Or Check2_6.Checked = True Or Check2_7.Checked = True Or Check2_8.Checked = True Or Check2_9.Checked = True Or Check2_10.Checked = True Or Check2_11.Checked = True Or Check2_13.Checked = True Then
-			MutluSozer = True
+			Level2Filtre = True
 			If Check2_1.Checked = True Then 
 				B25 = True
 			Else
@@ -366,7 +366,7 @@ Partial Friend Class frmProhibit
 				LND5 = False
 			End If
 		Else
-			MutluSozer = False
+			Level2Filtre = False
 			B25 = False
 			SRK = False
 			OGS = False
@@ -382,8 +382,8 @@ Partial Friend Class frmProhibit
 			LND5 = False
 		End If
 		
-		' This must stay after the MutluSozer block. Check2_12 is not among the boxes that set
-		' MutluSozer, and the Else branch clears SEA3B, so this is what gives SEA3B its real value
+		' This must stay after the Level2Filtre block. Check2_12 is not among the boxes that set
+		' Level2Filtre, and the Else branch clears SEA3B, so this is what gives SEA3B its real value
 		' in both cases.
 		If Check2_12.Checked = True Then 
 			SEA3B = True

@@ -14,7 +14,7 @@ Partial Friend Class frmProhibit
 		'
 		' SAYILARIN ELENMESİ..............................................
 		'
-		Dim i As String
+		Dim TopListesi As String
 
 		If n > 0 Then
 			For x = 1 To 49
@@ -63,20 +63,20 @@ Partial Friend Class frmProhibit
 			'
 			' Kombinasyon sayısı 1 ise........................................
 			'
-			i = ""
+			TopListesi = ""
 			If Banko(0) > 0 Then
 				For x = 1 To Banko(0)
-					i = i & "  " & CStr(Banko(x))
+					TopListesi = TopListesi & "  " & CStr(Banko(x))
 				Next x
 			End If
 			' One combination means the pool exactly fills the free slots, so the ticket is the
 			' fixed numbers plus the whole pool.
 			For x = 1 To S(0)
-				i = i & "  " & CStr(S(x))
+				TopListesi = TopListesi & "  " & CStr(S(x))
 			Next x
 
 			Beep()
-			MsgBox("Sadece 1 kombinasyon var !" & vbCr & vbCr & "Toplar: " & i, MsgBoxStyle.Exclamation, "SKORLOTO 2005 Kombinatör")
+			MsgBox("Sadece 1 kombinasyon var !" & vbCr & vbCr & "Toplar: " & TopListesi, MsgBoxStyle.Exclamation, "SKORLOTO 2005 Kombinatör")
 			Exit Sub
 		Else
 			Beep()

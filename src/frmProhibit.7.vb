@@ -2,9 +2,8 @@ Partial Friend Class frmProhibit
     Inherits System.Windows.Forms.Form
     ' Eleme kriterlerine göre kombinasyon listesinin elemesi...
     Private Sub EliminateCombinationList()
-        ' i keeps the starting combination count and j the surviving count, both for the final
-        ' report.
-        Dim i, j As String
+        ' The starting and the surviving combination counts, both for the final report.
+        Dim ToplamKombinasyon, UygunKombinasyon As String
         ' This is taken before the error handler is set, so the handler can always report it.
         BaslamaZamani = Now.ToString
         ' Any runtime error below jumps to Hata. It reports the start and error times, then leaves
@@ -21,7 +20,7 @@ Partial Friend Class frmProhibit
             Kill("SKORLOTO.LST")
             Exit Sub
         End If
-        i = G ' Toplam kombinasyon sayısını string cinsinden değişkene alıyoruz...
+        ToplamKombinasyon = G ' Toplam kombinasyon sayısını string cinsinden değişkene alıyoruz...
         ' -----------------------------------------------------------------------
         ' TORBA VE BANKO'YU ELEMEK İÇİN SELEKTOR DİZİSİ HAZIRLANACAK...
         ' -----------------------------------------------------------------------
@@ -415,10 +414,10 @@ Partial Friend Class frmProhibit
         ' ------------------------------------------------
         BitisZamani = Now.ToString
         ' KayitNo is the number of records written to the new list.
-        j = KayitNo ' Filtrelemeden sonra kalan kombinasyon
+        UygunKombinasyon = KayitNo ' Filtrelemeden sonra kalan kombinasyon
         Text = " SKORLOTO 2005 Kombinatör  [ YASAKLAR & ZORUNLULUKLAR ]"
         Beep()
-        MsgBox("Toplam Kombinasyon = " & i & Chr(13) & "Uygun Kombinasyon = " & j & Chr(13) & "Eleme Başlangıcı = " & BaslamaZamani & Chr(13) & "Eleme Bitişi = " & BitisZamani, MsgBoxStyle.OkOnly, " SKORLOTO 2005.NET Kombinatör (u5.1) LİSTE ELEME")
+        MsgBox("Toplam Kombinasyon = " & ToplamKombinasyon & Chr(13) & "Uygun Kombinasyon = " & UygunKombinasyon & Chr(13) & "Eleme Başlangıcı = " & BaslamaZamani & Chr(13) & "Eleme Bitişi = " & BitisZamani, MsgBoxStyle.OkOnly, " SKORLOTO 2005.NET Kombinatör (u5.1) LİSTE ELEME")
 BITIR:  Exit Sub
         ' HATA İŞLEME:
 Hata:   BitisZamani = Now.ToString

@@ -135,7 +135,7 @@ Partial Friend Class frmProhibit
                 Next
             End If
         End If
-        If MutluSozer = True Then
+        If Level2Filtre = True Then
             ' SimilarityCheck runs only when Level2Filtering passes.
             If Level2Filtering() = True Then If SimilarityCheck() = True Then Conditions = True
         Else

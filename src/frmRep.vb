@@ -597,11 +597,11 @@ L2:     Beep()
     Private Sub SHBenzerlikleriGoster()
         'Show Similarities Screen
         Dim SonucNo As Short
-        Dim lstk(6) As Short
+        Dim SonSonuc(6) As Short
         Dim SKREC As Short, SKREC2 As Short
-        Dim simayniMAXLAST As Short, kylfndSHMAX As Short, SonKyln As Short
-        Dim simayniMAXLAST2 As Short, kylfndSHMAX2 As Short
-        Dim sim(6) As Short, SimY As Boolean
+        Dim AyniSayisi As Short, EnCokAyni As Short, SonKyln As Short
+        Dim AyniSayisi2 As Short, EnCokAyni2 As Short
+        Dim OncekiSonuc(6) As Short, SimY As Boolean
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         '
         SonucNo = FreeFile()
@@ -614,21 +614,21 @@ L2:     Beep()
             FileClose(SonucNo)
         Else
             FileGet(SonucNo, Kolon, SonKyln)
-            lstk(1) = Kolon.Sayi1
-            lstk(2) = Kolon.Sayi2
-            lstk(3) = Kolon.Sayi3
-            lstk(4) = Kolon.Sayi4
-            lstk(5) = Kolon.Sayi5
-            lstk(6) = Kolon.Sayi6
-            ' With only one result, sim stays all zero and can match only a zero entry.
+            SonSonuc(1) = Kolon.Sayi1
+            SonSonuc(2) = Kolon.Sayi2
+            SonSonuc(3) = Kolon.Sayi3
+            SonSonuc(4) = Kolon.Sayi4
+            SonSonuc(5) = Kolon.Sayi5
+            SonSonuc(6) = Kolon.Sayi6
+            ' With only one result, OncekiSonuc stays all zero and can match only a zero entry.
             If SonKyln > 1 Then
                 FileGet(SonucNo, Kolon, (SonKyln - 1))
-                sim(1) = Kolon.Sayi1
-                sim(2) = Kolon.Sayi2
-                sim(3) = Kolon.Sayi3
-                sim(4) = Kolon.Sayi4
-                sim(5) = Kolon.Sayi5
-                sim(6) = Kolon.Sayi6
+                OncekiSonuc(1) = Kolon.Sayi1
+                OncekiSonuc(2) = Kolon.Sayi2
+                OncekiSonuc(3) = Kolon.Sayi3
+                OncekiSonuc(4) = Kolon.Sayi4
+                OncekiSonuc(5) = Kolon.Sayi5
+                OncekiSonuc(6) = Kolon.Sayi6
             End If
             FileClose(SonucNo)
             DosyaNo = FreeFile()
@@ -643,62 +643,62 @@ L2:     Beep()
                 For M = 1 To 6
                     ' Leaving at the first match counts each ticket number at most once, even when
                     ' the result holds the same value twice.
-                    If Kolon.Sayi1 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast
+                    If Kolon.Sayi1 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast
                 Next M
 AfterSimLast:
                 For M = 1 To 6
-                    If Kolon.Sayi2 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast2
+                    If Kolon.Sayi2 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast2
                 Next M
 AfterSimLast2:
                 For M = 1 To 6
-                    If Kolon.Sayi3 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast3
+                    If Kolon.Sayi3 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast3
                 Next M
 AfterSimLast3:
                 For M = 1 To 6
-                    If Kolon.Sayi4 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast4
+                    If Kolon.Sayi4 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast4
                 Next M
 AfterSimLast4:
                 For M = 1 To 6
-                    If Kolon.Sayi5 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast5
+                    If Kolon.Sayi5 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast5
                 Next M
 AfterSimLast5:
                 For M = 1 To 6
-                    If Kolon.Sayi6 = lstk(M) Then simayniMAXLAST = simayniMAXLAST + 1 : GoTo AfterSimLast6
+                    If Kolon.Sayi6 = SonSonuc(M) Then AyniSayisi = AyniSayisi + 1 : GoTo AfterSimLast6
                 Next M
 AfterSimLast6:
                 ' The strict > keeps the first record that reaches the maximum, not the last.
-                If simayniMAXLAST > kylfndSHMAX Then kylfndSHMAX = simayniMAXLAST : SKREC = dx
+                If AyniSayisi > EnCokAyni Then EnCokAyni = AyniSayisi : SKREC = dx
                 ' The counter is reused for every record, so it must be cleared before the next
                 ' one.
-                simayniMAXLAST = 0
+                AyniSayisi = 0
                 For M = 1 To 6
-                    If Kolon.Sayi1 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast_2
+                    If Kolon.Sayi1 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast_2
                 Next M
 AfterSimLast_2:
                 For M = 1 To 6
-                    If Kolon.Sayi2 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast22
+                    If Kolon.Sayi2 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast22
                 Next M
 AfterSimLast22:
                 For M = 1 To 6
-                    If Kolon.Sayi3 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast32
+                    If Kolon.Sayi3 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast32
                 Next M
 AfterSimLast32:
                 For M = 1 To 6
-                    If Kolon.Sayi4 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast42
+                    If Kolon.Sayi4 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast42
                 Next M
 AfterSimLast42:
                 For M = 1 To 6
-                    If Kolon.Sayi5 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast52
+                    If Kolon.Sayi5 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast52
                 Next M
 AfterSimLast52:
                 For M = 1 To 6
-                    If Kolon.Sayi6 = sim(M) Then simayniMAXLAST2 = simayniMAXLAST2 + 1 : GoTo AfterSimLast62
+                    If Kolon.Sayi6 = OncekiSonuc(M) Then AyniSayisi2 = AyniSayisi2 + 1 : GoTo AfterSimLast62
                 Next M
 AfterSimLast62:
-                If simayniMAXLAST2 > kylfndSHMAX2 Then kylfndSHMAX2 = simayniMAXLAST2 : SKREC2 = dx
-                simayniMAXLAST2 = 0
+                If AyniSayisi2 > EnCokAyni2 Then EnCokAyni2 = AyniSayisi2 : SKREC2 = dx
+                AyniSayisi2 = 0
             Next dx
-            If kylfndSHMAX > 0 Or kylfndSHMAX2 > 0 Then SimY = True
+            If EnCokAyni > 0 Or EnCokAyni2 > 0 Then SimY = True
         End If
 
         FileClose(DosyaNo)
@@ -707,9 +707,9 @@ AfterSimLast62:
         If SimY Then
             Beep()
             If RTYPE = 1 Then
-                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Kombinasyonların Son Sonuçlarla Benzerlikleri")
+                MsgBox("Son Hafta ile ençok benzerlik= " & EnCokAyni & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & EnCokAyni2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Kombinasyonların Son Sonuçlarla Benzerlikleri")
             Else
-                MsgBox("Son Hafta ile ençok benzerlik= " & kylfndSHMAX & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & kylfndSHMAX2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Oynananların Son Sonuçlarla Benzerlikleri")
+                MsgBox("Son Hafta ile ençok benzerlik= " & EnCokAyni & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC & " ]" & Chr(13) & Chr(13) & "Sondan 2. Hafta ile ençok benzerlik= " & EnCokAyni2 & Chr(13) & "[ İlk Ençok Benzer Kolon= " & SKREC2 & " ]", MsgBoxStyle.OkOnly, " Oynananların Son Sonuçlarla Benzerlikleri")
             End If
         End If
         Exit Sub
@@ -894,7 +894,7 @@ AfterSimLast62:
     ''' first and zero counts last.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
-        Dim x As Short, xtx As Short, n As Short
+        Dim x As Short, Seviye As Short, n As Short
         Dim topMargin As Single = 0.0!, leftMargin As Single
         'Şu anki cursorun y ekseni üzerindeki yerini tutacak değişken
         Dim y As Single = 0.0!
@@ -909,9 +909,9 @@ AfterSimLast62:
         leftMargin = e.MarginBounds.Left 'sayfanın soluna yaslanma/boşluk bırakılmışsa sol taraftan uzaklığı alır
 
         topMargin = e.MarginBounds.Top 'sayfanın üst tarafından uzaklık/boşluk bırakılmışsa bu uzaklık alınır
-        ' xtx starts at the highest count and steps down to 1.
+        ' Seviye starts at the highest count and steps down to 1.
         For x = 1 To 49
-            If tor(x) > xtx Then xtx = tor(x)
+            If tor(x) > Seviye Then Seviye = tor(x)
         Next
         strLine = "< SKORLOTO 2005.NET Kombinatör >   " & DateTime.Now.ToShortDateString
         y = topMargin
@@ -928,9 +928,9 @@ AfterSimLast62:
         y = topMargin + 2 * font.GetHeight(e.Graphics)
         e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
         n = 3
-        Do Until xtx < 1
+        Do Until Seviye < 1
             For x = 1 To 49
-                If tor(x) = xtx Then
+                If tor(x) = Seviye Then
                     n = n + 1
                     If x > 9 Then
                         strLine = " " & x & " : " & tor(x) & " kez..."
@@ -941,7 +941,7 @@ AfterSimLast62:
                     e.Graphics.DrawString(strLine, font, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
                 End If
             Next
-            xtx = xtx - 1
+            Seviye = Seviye - 1
         Loop
         For x = 1 To 49
             If tor(x) = 0 Then

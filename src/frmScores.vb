@@ -97,9 +97,8 @@ Friend Class frmScores
 	End Sub
 	
 	Private Sub ShowScores()
-        ' This local ResultNo hides the form's field, so scanning never moves the browsed result.
-        ' It first holds the best hit count, then counts the rows in each group.
-        Dim ResultNo As Short
+        ' Isabet first holds the best hit count, then counts the rows in each group.
+        Dim Isabet As Short
         Dim i As Short
 
         For X = 0 To 5
@@ -137,7 +136,7 @@ Friend Class frmScores
                     Y = Y + 1
                 End If
             Next X
-            If Y > ResultNo Then ResultNo = Y
+            If Y > Isabet Then Isabet = Y
             ' The hit count is written back into the combination file; the listing pass below
             ' reads it from Referans instead of counting again.
             Kolon.Referans = Y
@@ -145,7 +144,7 @@ Friend Class frmScores
             Me.Text = "Faz 1 - Kolon= " & KayitNo
         Next KayitNo
 
-        If ResultNo < 3 Then
+        If Isabet < 3 Then
             Text1.Text = Chr(13) & Chr(10) & " Hiç bir kolona ikramiye isabet etmedi..."
         Else
             ' Any error while building the list jumps to L1, which reports the total so far and
@@ -154,24 +153,24 @@ Friend Class frmScores
             X = 2
             ' Groups run from the best count down to 3, since fewer than 3 hits wins nothing. With
             ' a best of 5, groups 5, 4 and 3 are listed.
-            For n = ResultNo To 3 Step -1
-                ResultNo = 0
+            For n = Isabet To 3 Step -1
+                Isabet = 0
                 For KayitNo = 1 To SonKayit
                     Me.Text = "Faz " & CStr(X) & " - Kolon= " & KayitNo
                     FileGet((DosyaNo), Kolon, KayitNo)
                     If Kolon.Referans = n Then
                         ' A zero count means this is the first row of the group, so the group
                         ' heading goes first.
-                        If ResultNo = 0 Then
+                        If Isabet = 0 Then
                             Text1.Text &= Chr(13) & Chr(10) & CStr(n) & " Tutturulan Kolonlar:" & Chr(13) & Chr(10) & " Kolon " & KayitNo & " :    " & Kolon.Sayi1 & " , " & Kolon.Sayi2 & " , " & Kolon.Sayi3 & " , " & Kolon.Sayi4 & " , " & Kolon.Sayi5 & " , " & Kolon.Sayi6 & Chr(13) & Chr(10)
                         Else
                             Text1.Text &= " Kolon " & KayitNo & " :    " & Kolon.Sayi1 & " , " & Kolon.Sayi2 & " , " & Kolon.Sayi3 & " , " & Kolon.Sayi4 & " , " & Kolon.Sayi5 & " , " & Kolon.Sayi6 & Chr(13) & Chr(10)
                         End If
-                        ResultNo = ResultNo + 1
+                        Isabet = Isabet + 1
                     End If
                 Next KayitNo
                 X = X + 1
-                r = r + ResultNo
+                r = r + Isabet
             Next n
             Text1.Text = Text1.Text & Chr(13) & Chr(10) & r & " kolona ikramiye isabet etti..."
         End If

@@ -7,7 +7,7 @@ Partial Friend Class frmYasak2
 		Dim FF, n As Short
 		Dim B As Char
 		Dim tmp As String
-		Dim DualsNum As Short
+		Dim Konum As Short
 		
 		Beep()
 		If MsgBox("Yasak İkilileri SKORLOTO.TXT dosyasına yazdırmak istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "SKORLOTO 2005.NET Kombinatör") = MsgBoxResult.Yes Then
@@ -21,17 +21,17 @@ Partial Friend Class frmYasak2
 			FileOpen(FF, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
 			
 			tmp = "< SKORLOTO 2005.NET Kombinatör >" & vbCrLf & "Yasak İkililer [ " & Now & " ]" & vbCrLf
-			DualsNum = Len(tmp)
-			n = DualsNum
+			Konum = Len(tmp)
+			n = Konum
 			Text = " Dosyaya yazılıyor..."
-			' The loop counter reuses DualsNum, which ends one past the header length. That is why
+			' The loop counter reuses Konum, which ends one past the header length. That is why
 			' the length is saved in n and restored afterwards as the running write position.
-			For DualsNum = 1 To DualsNum
-				B = Mid(tmp, DualsNum, 1)
-				FilePut(FF, B, DualsNum)
-				Text = " BYTE= " & DualsNum
+			For Konum = 1 To Konum
+				B = Mid(tmp, Konum, 1)
+				FilePut(FF, B, Konum)
+				Text = " BYTE= " & Konum
 			Next 
-			DualsNum = n
+			Konum = n
 			
 			Dim ii, i As Short
 			' Each ball's heading starts with the line break left over from the previous ball.
@@ -40,14 +40,14 @@ Partial Friend Class frmYasak2
 			For n = 1 To 49 ' Balls
 				tmp = tmp & n & " ile yanyana gelmesi yasak olan toplar :" & vbCrLf
 				ii = Len(tmp)
-				' Positions continue from the bytes already written. Subtracting DualsNum maps
+				' Positions continue from the bytes already written. Subtracting Konum maps
 				' them back to characters 1..ii of tmp.
-				For i = DualsNum + 1 To DualsNum + ii
-					B = Mid(tmp, i - DualsNum, 1)
+				For i = Konum + 1 To Konum + ii
+					B = Mid(tmp, i - Konum, 1)
 					FilePut(FF, B, i)
 				Next 
-				DualsNum = DualsNum + ii
-				Text = " BYTE= " & DualsNum
+				Konum = Konum + ii
+				Text = " BYTE= " & Konum
 				
 				tmp = ""
 				For i = 1 To 49
@@ -61,15 +61,15 @@ Partial Friend Class frmYasak2
 				If ii > 1 Then
 					tmp = tmp & vbCrLf
 					ii = ii + 1
-					For i = DualsNum + 1 To DualsNum + ii
+					For i = Konum + 1 To Konum + ii
 						' Reading starts at character 2, which drops the leading comma. For
 						' example, ",7,12" plus CRLF gives 7 characters, and 6 bytes "7,12"+CRLF
 						' are written.
-						B = Mid(tmp, i + 1 - DualsNum, 1)
+						B = Mid(tmp, i + 1 - Konum, 1)
 						FilePut(FF, B, i)
 					Next 
-					DualsNum = DualsNum + ii
-					Text = " BYTE= " & DualsNum
+					Konum = Konum + ii
+					Text = " BYTE= " & Konum
 					tmp = vbCrLf
 				Else
 					' A ball with no partners leaves a blank line before the next heading.
@@ -77,22 +77,22 @@ Partial Friend Class frmYasak2
 				End If
 			Next 
 			
-			DualsNum = DualsNum + 1
+			Konum = Konum + 1
 			B = vbCr
-			FilePut(FF, B, DualsNum)
-			DualsNum = DualsNum + 1
+			FilePut(FF, B, Konum)
+			Konum = Konum + 1
 			B = vbLf
-			FilePut(FF, B, DualsNum)
+			FilePut(FF, B, Konum)
 			
-			Text = " BYTE= " & DualsNum
+			Text = " BYTE= " & Konum
 			FileClose(FF)
 			
 			' The byte count shown comes from the file itself rather than from the running
 			' counter.
-			DualsNum = CShort(FileLen("SKORLOTO.TXT"))
+			Konum = CShort(FileLen("SKORLOTO.TXT"))
 			Text = " Yasak İkililer"
 			Beep()
-			MsgBox(Str(DualsNum) & " byte ""SKORLOTO.TXT"" dosyasına yazıldı.", MsgBoxStyle.OKOnly, "SKORLOTO 2005.NET Kombinatör")
+			MsgBox(Str(Konum) & " byte ""SKORLOTO.TXT"" dosyasına yazıldı.", MsgBoxStyle.OKOnly, "SKORLOTO 2005.NET Kombinatör")
 			Text = " " & AktifTop & " ile yanyana gelmesi yasak olan toplar."
 			Catch ex As Exception
 				If FF > 0 Then FileClose(FF)

@@ -67,9 +67,9 @@ L1:
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim YCoordinate As Single = 0
-        Dim Left As Single = e.MarginBounds.Left
-        Dim Top As Single = e.MarginBounds.Top
-        Dim Line As String = Nothing
+        Dim LeftMargin As Single = e.MarginBounds.Left
+        Dim TopMargin As Single = e.MarginBounds.Top
+        Dim Satir As String = Nothing
 
         ' Create font.
         Dim printFont = New Font("Microsoft Sans Serif", 11)
@@ -81,30 +81,30 @@ L1:
         ' Count is the line slot on the page. Page 1 has the title in slot 0, the header in slot 2
         ' and records from slot 4. Later pages have the header in slot 0 and records from slot 2.
         If sayfa = 1 Then
-            Line = "< SKORLOTO 2005.NET Kombinatör >"
-            YCoordinate = Top
+            Satir = "< SKORLOTO 2005.NET Kombinatör >"
+            YCoordinate = TopMargin
             ' Draw text to the printer.
-            e.Graphics.DrawString(Line, printFont, _
-            System.Drawing.Brushes.Black, Left, YCoordinate, _
+            e.Graphics.DrawString(Satir, printFont, _
+            System.Drawing.Brushes.Black, LeftMargin, YCoordinate, _
             New StringFormat())
-            Line = "Yasak Kombinasyonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa 1"
-            YCoordinate = Top + (2 * printFont.GetHeight(e.Graphics))
+            Satir = "Yasak Kombinasyonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa 1"
+            YCoordinate = TopMargin + (2 * printFont.GetHeight(e.Graphics))
             count = 4
         Else
-            Line = "Yasak Kombinasyonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa " & sayfa
-            YCoordinate = Top
+            Satir = "Yasak Kombinasyonlar Listesi [ " & DateTime.Now.ToShortDateString & " ]  Sayfa " & sayfa
+            YCoordinate = TopMargin
             count = 2
         End If
-        e.Graphics.DrawString(Line, printFont, _
-             System.Drawing.Brushes.Black, Left, YCoordinate, _
+        e.Graphics.DrawString(Satir, printFont, _
+             System.Drawing.Brushes.Black, LeftMargin, YCoordinate, _
              New StringFormat())
 
         Do While count < linesPerPage
-            Line = CombinationLineStr(KayitNo)
-            YCoordinate = Top + (count * printFont.GetHeight(e.Graphics))
+            Satir = CombinationLineStr(KayitNo)
+            YCoordinate = TopMargin + (count * printFont.GetHeight(e.Graphics))
             ' Draw text to the printer.
-            e.Graphics.DrawString(Line, printFont, _
-            System.Drawing.Brushes.Black, Left, YCoordinate, _
+            e.Graphics.DrawString(Satir, printFont, _
+            System.Drawing.Brushes.Black, LeftMargin, YCoordinate, _
             New StringFormat())
             count += 1
 
@@ -115,11 +115,11 @@ L1:
             Else
                 ' The extra step leaves one blank slot before the total line.
                 count += 1
-                Line = "< Toplam " & SonKayit & " kolon. >"
-                YCoordinate = Top + (count * printFont.GetHeight(e.Graphics))
+                Satir = "< Toplam " & SonKayit & " kolon. >"
+                YCoordinate = TopMargin + (count * printFont.GetHeight(e.Graphics))
 
-                e.Graphics.DrawString(Line, printFont, _
-                 System.Drawing.Brushes.Black, Left, YCoordinate, _
+                e.Graphics.DrawString(Satir, printFont, _
+                 System.Drawing.Brushes.Black, LeftMargin, YCoordinate, _
                  New StringFormat())
 
                 ' After the last line, signal that all the pages are printed.

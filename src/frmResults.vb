@@ -108,10 +108,8 @@ Friend Class frmResults
 	Case System.Windows.Forms.Keys.F11
 	AboutResults()
     Case System.Windows.Forms.Keys.F12
-        Dim Mesaj As String
         Beep()
-        Mesaj = "Sonuçların 10 adet filtreye uygunluğunu test etmek istiyormusunuz?"
-        If MsgBox(Mesaj, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "SKORLOTO 2005 Kombinatör") = MsgBoxResult.Yes Then
+        If MsgBox("Sonuçların 10 adet filtreye uygunluğunu test etmek istiyormusunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "SKORLOTO 2005 Kombinatör") = MsgBoxResult.Yes Then
             ResFileNo = FreeFile()
             FileOpen(ResFileNo, "SKORLOTO.RES", OpenMode.Random, , , Len(Kolon))
             ' The order is fixed: 0 opens SKORLOTO.TXT and writes the header, 1 to 10 run the
@@ -264,7 +262,7 @@ Friend Class frmResults
     End Sub
 
     Private Sub DeleteRecord()
-        Dim YskCikti As Short
+        Dim YrsDosyaNo As Short
         Beep()
         If RecordNo < 1 Then
             Text1(0).Focus()
@@ -285,12 +283,12 @@ Friend Class frmResults
         If Dir$("SKORLOTO.YRS") = "SKORLOTO.YRS" Then Kill("SKORLOTO.YRS")
         ResFileNo = FreeFile()
         FileOpen(ResFileNo, "SKORLOTO.RES", OpenMode.Random, , , Len(Kolon))
-        YskCikti = FreeFile()
-        FileOpen(YskCikti, "SKORLOTO.YRS", OpenMode.Random, , , Len(Kolon))
+        YrsDosyaNo = FreeFile()
+        FileOpen(YrsDosyaNo, "SKORLOTO.YRS", OpenMode.Random, , , Len(Kolon))
         If RecordNo > 1 Then
             For YN = 1 To RecordNo - 1
                 FileGet(ResFileNo, Kolon, YN)
-                FilePut(YskCikti, Kolon, YN)
+                FilePut(YrsDosyaNo, Kolon, YN)
             Next YN
         Else
             ' After the For loop YN already equals RecordNo, the first slot after the kept
@@ -300,12 +298,12 @@ Friend Class frmResults
         If RecordNo < Bitis Then
             For RecordNo = RecordNo + 1 To Bitis
                 FileGet(ResFileNo, Kolon, RecordNo)
-                FilePut(YskCikti, Kolon, YN)
+                FilePut(YrsDosyaNo, Kolon, YN)
                 YN = YN + 1
             Next RecordNo
         End If
         FileClose(ResFileNo)
-        FileClose(YskCikti)
+        FileClose(YrsDosyaNo)
         ' SKORLOTO.ORS keeps the file as it was before the delete; the filtered copy then replaces
         ' SKORLOTO.RES.
         FileCopy("SKORLOTO.RES", "SKORLOTO.ORS")
@@ -388,10 +386,8 @@ Friend Class frmResults
     End Sub
 
     Private Sub DeleteAllResults()
-        Dim Zb As String
-        Zb = "Sonuçlar ('SKORLOTO.RES') dosyasını silmek istiyormusunuz ?"
         Beep()
-        If MsgBox(Zb, MsgBoxStyle.YesNo + MsgBoxStyle.Question, " SKORLOTO 2005 Kombinatör") = MsgBoxResult.Yes Then
+        If MsgBox("Sonuçlar ('SKORLOTO.RES') dosyasını silmek istiyormusunuz ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, " SKORLOTO 2005 Kombinatör") = MsgBoxResult.Yes Then
             FileCopy("SKORLOTO.RES", "SKORLOTO.ORS")
             Kill("SKORLOTO.RES")
             ResFileNo = FreeFile()
@@ -588,7 +584,7 @@ Friend Class frmResults
     Private Sub AddNewRecord()
         Beep()
         ' RecordNo is a Short, so 32767 is the highest record number it can hold.
-        If Bitis >= 32767 Then
+        If Bitis >= Short.MaxValue Then
             MsgBox("32767 sonuç kolonu var... Yeni bir kolon ekleyemezsiniz !", MsgBoxStyle.Exclamation, "! HATA !")
         Else
             Combo1.Text = "0"

@@ -39,14 +39,14 @@ Friend Class frmYS2Flt
 			MinRep1 = Val(Text1.Text)
 		Else
 			Text1.Text = "32767"
-			MinRep1 = 32767
+			MinRep1 = Short.MaxValue
 		End If
 		
 		If Val(Text2.Text) < 32768 Then
 			MinRep2 = Val(Text2.Text)
 		Else
 			Text2.Text = "32767"
-			MinRep2 = 32767
+			MinRep2 = Short.MaxValue
 		End If
 		
 		Command2.Text = "Kapat"

@@ -54,7 +54,6 @@ Friend Class frmCLPrint
 		FileOpen(DosyaNo, "SKORLOTO.LST", OpenMode.Random, , , Len(Kolon))
 
 		If KLTDY = True Then
-			On Error GoTo WErr
 			WriteCombinationList()
 		Else
 			' Resume Next continues after the failing statement, so the list file is still closed
@@ -91,11 +90,6 @@ PErr:
 		Beep()
 		MsgBox("Printer hazır değil !", MsgBoxStyle.OkOnly, "! HATA !")
 		Resume Next
-
-WErr:
-		Beep()
-		MsgBox(Err.Description, MsgBoxStyle.OkOnly, "! HATA !")
-		Resume PrintEnd
 	End Sub
 
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
@@ -146,6 +140,7 @@ WErr:
 		Dim X As Char
 
 		NL = Chr(13) & Chr(10)
+		Try
 
 		' Binary mode does not shorten an existing file, so an older, longer SKORLOTO.TXT would
 		' keep its trailing bytes.
@@ -156,7 +151,6 @@ WErr:
 		DosyaNo = FreeFile
 
 		FileOpen(DosyaNo, "SKORLOTO.TXT", OpenMode.Binary, , , 1)
-		Try
 
 		txtDocument = "< SKORLOTO 2005 Randomizer >" & NL & "6/49 Kombinasyon Listesi [ " & Now & " ]" & NL & NL
 
@@ -238,15 +232,18 @@ WErr:
 			Me.Text = " BYTE= " & KL
 		Next KL
 
-		Finally
-			FileClose(DosyaNo)
-		End Try
+		FileClose(DosyaNo)
 
 		Me.Text = " Kombinasyon Listesi"
 
 		KayitNo = FileLen("SKORLOTO.TXT")
 		Beep()
 		MsgBox(Str(KayitNo) & " byte " & Chr(34) & "SKORLOTO.TXT" & Chr(34) & " dosyasına yazıldı.", MsgBoxStyle.OkOnly, "SKORLOTO 2005 Randomizer")
+		Catch ex As Exception
+			If DosyaNo > 0 Then FileClose(DosyaNo)
+			Beep()
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, "! HATA !")
+		End Try
 
 	End Sub
 

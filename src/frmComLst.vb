@@ -1372,7 +1372,10 @@ Friend Class frmComLst
                 FileClose(DosyaNo)
                 ' Uyarı ver
                 Beep()      ' Sesli uyar
-                ' An empty list file is reported and left on disk.
+                ' An empty list file is reported and left on disk. The window closes first, as with
+                ' no file: once the warning closes, the window would get the focus back and
+                ' Activated would show the warning again.
+                Me.Close()
                 MsgBox("Kombinasyon listesi dosyası 'SKORLOTO.LST' boş!", MsgBoxStyle.Exclamation, " SKORLOTO 2005 Kombinatör")
                 Exit Sub
                 '

@@ -23,6 +23,10 @@ Public Class ComLstTests
         Next
         Assert.Equal(25, Lines().Count)
         Assert.Contains("Sayfa 3", f.Text)
+        ' An empty list file is reported once, and the window closes.
+        File.WriteAllBytes(DataFile(".LST"), {})
+        Assert.Equal({"Kombinasyon listesi dosyası 'SKORLOTO.LST' boş!"}, Answering(Sub() Activated(f)))
+        Assert.False(f.Visible)
     End Sub
 
     <Fact>

@@ -901,6 +901,8 @@ PrinterOFF:
         Dim A As Char
         Dim Yazi As String
         Dim D As Short
+        ' Each record's draw date, kept while the test outcome stands in its place.
+        Dim Tarih(Bitis) As Integer
         Select Case TestItem
             Case 0
                 ' LL is the running byte position in SKORLOTO.TXT across all calls, so it is reset
@@ -970,7 +972,8 @@ PrinterOFF:
             Next x
             ' Overwrites Referans in SKORLOTO.RES with the test outcome, 0 when the rule fails and
             ' TestItem when it passes, and stores the six numbers back in ascending order. Phase 2
-            ' reads this value back from the file.
+            ' reads this value back from the file and puts the draw date back.
+            Tarih(D) = Kolon.Referans
             Kolon.Referans = ResultsTesting(TestItem)
             Kolon.Sayi1 = SM(1)
             Kolon.Sayi2 = SM(2)
@@ -1038,7 +1041,7 @@ PrinterOFF:
                 Next y
                 r = r + 1
             End If
-            Kolon.Referans = True
+            Kolon.Referans = Tarih(D)
             FilePut(ResFileNo, Kolon, D)
         Next D
         Me.Text = "TEST " & TestItem & "  Faz= 3"

@@ -164,6 +164,8 @@ Public Class ResultsTests
         Assert.Contains(Ansi("* 17'den küçük en az 1, 25'den büyük en az 1 sayı koşulu:" & vbCrLf & "    Sonuç 1-  01, 02, 03, 04, 05, 06" & vbCrLf & "    Koşula Uymayan= % " & 33.3 & vbCrLf & "*"), Text)
         Assert.Contains(Ansi("* 6 tek sayı veya 6 çift sayı olamaz koşulu:" & vbCrLf & "    Koşula Uymayan= YOK" & vbCrLf), Text)
         Assert.EndsWith(Ansi("<Toplam 3 sonuç (1-3) test edildi.>" & vbCrLf), Text)
+        ' The test leaves each draw date in place.
+        Assert.Equal(2005165, ReadDate(2))
     End Sub
 
     <Fact>

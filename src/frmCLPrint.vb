@@ -61,7 +61,7 @@ Friend Class frmCLPrint
 			On Error GoTo PErr
 			Me.Text = " Yazmaya hazırlanıyor..."
 			If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-				PrintDialog1.Document = PrintDocument1
+				PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
 			Else
 				GoTo PrintEnd
 			End If

@@ -116,7 +116,7 @@ Printer_error_control_label:
         ' restores the title.
         On Error GoTo L2
         If PrintDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument2
+            PrintDocument2.PrinterSettings = PrintDialog1.PrinterSettings
         Else
             GoTo L1
         End If
@@ -151,7 +151,7 @@ L2:     Beep()
         End If
         Me.Text = " Yazmaya hazırlanıyor..."
         If PrintDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument3
+            PrintDocument3.PrinterSettings = PrintDialog1.PrinterSettings
         Else
             GoTo L1
         End If
@@ -547,7 +547,7 @@ L2:     Beep()
         Me.Text = " Yazmaya hazırlanıyor..."
         On Error GoTo L2
         If PrintDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument1
+            PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Else
             GoTo L1
         End If

@@ -863,7 +863,7 @@ Friend Class frmResults
 
         Me.Text = " Yazmaya hazırlanıyor..."
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument1
+            PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Else
             GoTo Canceled
         End If

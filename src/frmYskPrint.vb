@@ -36,7 +36,7 @@ Friend Class frmYskPrint
         Text = " Yazmaya hazırlanıyor..."
 
         If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = PrintDocument1
+            PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         Else : GoTo L0
         End If
 

@@ -1,5 +1,6 @@
-' Printing: each print job as a user runs it (its window, its question answered Yes, the print
-' dialog's OK), read back from the PDF the printer stand-in (stubs/printer/start.sh) leaves in ~/PDF.
+' Printing: each print job as a user runs it (its window, its question answered Yes, two copies
+' chosen in the print dialog and its OK), read back from the PDF the printer stand-in
+' (stubs/printer/start.sh) leaves in ~/PDF.
 
 Public Class PrintTests
 
@@ -13,10 +14,12 @@ Public Class PrintTests
         Answering(Sub() Forms.frmProhibit.Show())
         Forms.frmComLst.Show()
         Press(Forms.frmComLst, Keys.F2)
-        Dim p As Form = Forms.frmCLPrint
+        Dim p As Global.sl2005k.frmCLPrint = Forms.frmCLPrint
         Assert.Equal("Liste yazıcıya gönderilecek...", Child(p, "Label4").Text)
         Child(p, "Text1").Text = "2"
+        p.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() CType(Child(p, "Command1"), Button).PerformClick(), "Yes", "OK")
+        Assert.Equal(2S, p.PrintDocument1.PrinterSettings.Copies)
         Printed("Kombinatör > 6/49 Kombinasyon Listesi [ " & Today.ToShortDateString() & " ] Sayfa 1 Kolon 002 - 02 03 04 05 06 07 [ 027 ] Kolon 003 ", Pdf)
         Printed(" Sayfa 2 Kolon ", Pdf)
         Printed(" Sayfa 3 Kolon ", Pdf)
@@ -56,38 +59,52 @@ Public Class PrintTests
         WriteColumns(".YSK", {3, 14, 22, 31, 40, 49})
         Forms.frmYSK6.Show()
         Press(Forms.frmYSK6, Keys.F6)
-        Dim p As Form = Forms.frmYskPrint
+        Dim p As Global.sl2005k.frmYskPrint = Forms.frmYskPrint
         CType(Child(p, "Option2"), RadioButton).Checked = True
         Assert.Equal("Bas", Child(p, "Command1").Text)
+        p.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() CType(Child(p, "Command1"), Button).PerformClick(), "Yes", "OK")
+        Assert.Equal(2S, p.PrintDocument1.PrinterSettings.Copies)
         Printed("Kombinatör > Yasak Kombinasyonlar Listesi [ " & Today.ToShortDateString() & " ] Sayfa 1 Kolon 1 - 03 14 22 31 40 49 [ 159 ] < Toplam 1 kolon. >", Pdf)
     End Sub
 
     <Fact>
     Public Sub ResultsPrintWithF9()
         WriteColumns(".RES", {1, 2, 3, 4, 5, 6}, {3, 14, 22, 31, 40, 49})
-        Forms.frmResults.Show()
+        Dim r As Global.sl2005k.frmResults = Forms.frmResults
+        r.Show()
+        r.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() Press(Forms.frmResults, Keys.F9), "Yes", "OK")
+        Assert.Equal(2S, r.PrintDocument1.PrinterSettings.Copies)
         Printed("Kombinatör > SAYISAL LOTO Sonuçları [ " & Today.ToShortDateString() & " ] Sayfa 1 Sonuç 1 - 01, 02, 03, 04, 05, 06 [021] Sonuç 2 - 03, 14, 22, 31, 40, 49 [159] < Toplam 2 sonuç. >", Pdf)
         Assert.StartsWith(" 6/49 Sonuçları...  Kolon= ", Forms.frmResults.Text)
     End Sub
 
     <Fact>
     Public Sub RepetitionsF1PrintsTheBallCounts()
+        Dim r As Global.sl2005k.frmRep = Forms.frmRep
+        r.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() Press(OpenRep(), Keys.F1), "Yes", "OK")
+        Assert.Equal(2S, r.PrintDocument2.PrinterSettings.Copies)
         Printed("Kombinatör > " & Today.ToShortDateString() & " ÇEKİLİŞLERDE ÇIKAN TOPLARIN TEKRAR SAYILARI [ Hafta= 1 - 3 ] 01 : 3 kez... 02 : 3 kez... 03 : 2 kez... 04 : 1 kez... 05 : 1 kez... 06 : 1 kez... 10 : 1 kez... 11 : 1 kez...", Pdf)
     End Sub
 
     <Fact>
     Public Sub RepetitionsF2PrintsThePairCounts()
+        Dim r As Global.sl2005k.frmRep = Forms.frmRep
+        r.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() Press(OpenRep(), Keys.F2), "Yes", "OK")
+        Assert.Equal(2S, r.PrintDocument3.PrinterSettings.Copies)
         Printed("Kombinatör > " & Today.ToShortDateString() & " ÇEKİLİŞLERDE ÇIKAN TOPLARIN İKİLİ TEKRAR SAYILARI [ Hafta= 1 -", Pdf)
         Printed(" 01, 02 : 3 kez... 01, 03 : 2 kez... 02, 03 : 2 kez... 01, 04 : 1 kez...", Pdf)
     End Sub
 
     <Fact>
     Public Sub RepetitionsF3PrintsSumsGroupsAndSimilarities()
+        Dim r As Global.sl2005k.frmRep = Forms.frmRep
+        r.PrintDialog1.PrinterSettings.Copies = 2
         Dim Pdf As String = Printing(Sub() Press(OpenRep(), Keys.F3), "Yes", "OK")
+        Assert.Equal(2S, r.PrintDocument1.PrinterSettings.Copies)
         Printed("Kombinatör > Sonuçların TOPLAM & GURUP DAĞILIMI & BENZERLİK Sayıları [ ", Pdf)
         Printed("İlk Kolon = 1 Son Kolon = 3 En Yüksek TOPLAM = 107 En Düşük TOPLAM = 21 ", Pdf)
         Printed("01-09 Arası En Yüksek Çıkma = 6 01-09 Arası En Düşük Çıkma = 2 ", Pdf)

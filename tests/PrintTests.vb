@@ -74,10 +74,10 @@ Public Class PrintTests
         Dim r As Global.sl2005k.frmResults = Forms.frmResults
         r.Show()
         r.PrintDialog1.PrinterSettings.Copies = 2
-        Dim Pdf As String = Printing(Sub() Press(Forms.frmResults, Keys.F9), "Yes", "OK")
+        Dim Pdf As String = Printing(Sub() Press(r, Keys.F9), "Yes", "OK")
         Assert.Equal(2S, r.PrintDocument1.PrinterSettings.Copies)
         Printed("Kombinatör > SAYISAL LOTO Sonuçları [ " & Today.ToShortDateString() & " ] Sayfa 1 Sonuç 1 - 01, 02, 03, 04, 05, 06 [021] Sonuç 2 - 03, 14, 22, 31, 40, 49 [159] < Toplam 2 sonuç. >", Pdf)
-        Assert.StartsWith(" 6/49 Sonuçları...  Kolon= ", Forms.frmResults.Text)
+        Assert.StartsWith(" 6/49 Sonuçları...  Kolon= ", r.Text)
     End Sub
 
     <Fact>
